@@ -1,0 +1,66 @@
+Partial Class Zweier_Block_Summe
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TB153 As System.Windows.Forms.TextBox
+    Friend WithEvents TB152 As System.Windows.Forms.TextBox
+    Friend WithEvents TB151 As System.Windows.Forms.TextBox
+    Friend WithEvents TB150 As System.Windows.Forms.TextBox
+    Friend WithEvents TB149 As System.Windows.Forms.TextBox
+    Friend WithEvents TB148 As System.Windows.Forms.TextBox
+    Friend WithEvents TB147 As System.Windows.Forms.TextBox
+    Friend WithEvents TB146 As System.Windows.Forms.TextBox
+    Friend WithEvents TB145 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox298 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox299 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox300 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox301 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox302 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox303 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox304 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox305 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox306 As System.Windows.Forms.TextBox
+    Friend WithEvents TB144 As System.Windows.Forms.TextBox
+    Friend WithEvents TB143 As System.Windows.Forms.TextBox
+    Friend WithEvents TB142 As System.Windows.Forms.TextBox
+    Friend WithEvents TB141 As System.Windows.Forms.TextBox
+    Friend WithEvents TB140 As System.Windows.Forms.TextBox
+    Friend WithEvents TB139 As System.Windows.Forms.TextBox
+    Friend WithEvents TB138 As System.Windows.Forms.TextBox
+    Friend WithEvents TB137 As System.Windows.Forms.TextBox
+    Friend WithEvents TB136 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox280 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox281 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox282 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox283 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox284 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox285 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox286 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox287 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox288 As System.Windows.Forms.TextBox
+    Friend WithEvents TB135 As System.Windows.Forms.TextBox
+    Friend WithEvents TB134 As System.Windows.Forms.TextBox
+    Friend WithEvents TB133 As System.Windows.Forms.TextBox
+    Friend WithEvents TB132 As System.Windows.Forms.TextBox
+    Friend WithEvents TB131 As System.Windows.Forms.TextBox
+    Friend WithEvents TB130 As System.Windows.Forms.TextBox
+    Friend WithEvents TB129 As System.Windows.Forms.TextBox
+    Friend WithEvents TB128 As System.Windows.Forms.TextBox
+    Friend WithEvents TB127 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox262 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox263 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox264 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox265 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox266 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox267 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox268 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox269 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox270 As System.Windows.Forms.TextBox
+    Friend WithEvents TB126 As System.Windows.Forms.TextBox
+    Friend WithEvents TB125 As System.Windows.Forms.TextBox
+    Friend WithEvents TB124 As System.Windows.Forms.TextBox
+    Friend WithEvents TB123 As System.Windows.Forms.TextBox
+    Friend WithEvents TB122 As System.Windows.Forms.TextBox
+    Friend WithEvents TB121 As System.Windows.Forms.TextBox
+    Friend WithEvents TB120 As System.Windows.Forms.TextBox
+
+End Class
