@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class Totogol_Tippumbau
     Inherits System.Windows.Forms.Form
 

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class Zweier_Block_Summe_Kylau
     Inherits System.Windows.Forms.Form
 

@@ -1,0 +1,60 @@
+Imports System.IO
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>Helpers the tests share: the start form, message boxes and hand-made .ToJ files.</summary>
+Public Module Hilfen
+
+    ''' <summary>Opens the start form and presses the entry with this caption; returns the form it opened.</summary>
+    Public Function Oeffnen(Beschriftung As String, Optional FormName As String = Nothing) As Form
+        Dim Start As New Hauptfenster()
+        Start.Show()
+        Dim Knopf = Start.FlowLayoutPanel1.Controls.OfType(Of Button)().Single(Function(b) b.Text = Beschriftung)
+        Knopf.PerformClick()
+        If FormName Is Nothing Then Return Nothing
+        Return Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Name = FormName)
+    End Function
+
+    ''' <summary>Runs Aktion, closes each message box it shows and returns their captions and texts.</summary>
+    Public Function Meldungen(Aktion As Action) As List(Of String)
+        Dim Texte As New List(Of String)
+        Dim Uhr As New Timer With {.Interval = 50}
+        AddHandler Uhr.Tick, Sub()
+                                 For Each Fenster In Application.OpenForms.Cast(Of Form)().ToList()
+                                     If Fenster.GetType().Name = "MessageBoxForm" Then
+                                         Texte.Add(Fenster.Text & ": " & CStr(Fenster.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Fenster)))
+                                         Fenster.Close()
+                                     ElseIf Fenster.Modal Then
+                                         Texte.Add(Fenster.Text)
+                                         Fenster.Close()
+                                     End If
+                                 Next
+                             End Sub
+        Uhr.Start()
+        Try
+            Aktion()
+        Finally
+            Uhr.Stop()
+        End Try
+        Return Texte
+    End Function
+
+    ''' <summary>Writes a .ToJ file of the given rows (strings of 0/1/2) and returns its path.</summary>
+    Public Function ToJDatei(SystemZahl As Byte, ParamArray Reihen() As String) As String
+        Dim Pfad = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".ToJ")
+        Using Writer As New BinaryWriter(File.Create(Pfad))
+            Writer.Write(Reihen.Length)
+            Writer.Write(SystemZahl)
+            For Each Reihe In Reihen
+                Dim Voll = Reihe.PadRight(15, "0"c)
+                For Block = 0 To 2
+                    Writer.Write(CByte(1 + Convert.ToInt32(Voll.Substring(Block * 5, 5).Aggregate(0, Function(s, c) s * 3 + AscW(c) - 48))))
+                Next
+            Next
+            Writer.Write(New Byte(8) {})
+            Writer.Write("Testsystem")
+        End Using
+        Return Pfad
+    End Function
+
+End Module
