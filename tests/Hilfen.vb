@@ -5,8 +5,12 @@ Imports System.IO
 ''' <summary>Helpers the tests share: the start form, message boxes and hand-made .ToJ files.</summary>
 Public Module Hilfen
 
-    ''' <summary>Opens the start form and presses the entry with this caption; returns the form it opened.</summary>
+    ''' <summary>Closes every open form, opens the start form and presses the entry with this caption;
+    ''' returns the form named FormName that it opened.</summary>
     Public Function Oeffnen(Beschriftung As String, Optional FormName As String = Nothing) As Form
+        For Each Fenster In Application.OpenForms.Cast(Of Form)().ToList()
+            Fenster.Close()
+        Next
         Dim Start As New Hauptfenster()
         Start.Show()
         Dim Knopf = Start.FlowLayoutPanel1.Controls.OfType(Of Button)().Single(Function(b) b.Text = Beschriftung)
