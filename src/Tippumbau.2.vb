@@ -10,7 +10,7 @@ Partial Public Class Tippumbau
     ''' Rebuilds every row of Tippreihen into Tippreihen2 with the replacement chosen for each game
     ''' and outcome, lists the rebuilt rows in ListBox2 and shows how many there are.
     ''' </summary>
-    Private Sub Button46_Click(sender As Object, e As EventArgs)
+    Private Sub Button46_Click(sender As Object, e As EventArgs) Handles Button46.Click
         Dim a3 As Integer
         Dim z2 As Integer
         Dim zz2 As Integer

@@ -93,7 +93,7 @@ Partial Public Class Verschieben
     ''' Drop handler for slot T6. It takes over the text, colour and Tag of the dragged label. The
     ''' handlers for T7 to T15 work the same way.
     ''' </summary>
-    Private Sub T6_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub T6_DragDrop(sender As Object, e As DragEventArgs) Handles T6.DragDrop
         Dim ctrl As Label
         ' GetData returns Nothing when the dropped data holds no Label, and the next line then
         ' throws NullReferenceException.
@@ -107,7 +107,7 @@ Partial Public Class Verschieben
         T6.Tag = ctrl.Tag
     End Sub
 
-    Private Sub T7_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub T7_DragDrop(sender As Object, e As DragEventArgs) Handles T7.DragDrop
         Dim ctrl As Label
         ctrl = e.Data.GetData(GetType(Label))
 
@@ -117,7 +117,7 @@ Partial Public Class Verschieben
         T7.Tag = ctrl.Tag
     End Sub
 
-    Private Sub T8_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub T8_DragDrop(sender As Object, e As DragEventArgs) Handles T8.DragDrop
         Dim ctrl As Label
         ctrl = e.Data.GetData(GetType(Label))
 
@@ -127,7 +127,7 @@ Partial Public Class Verschieben
         T8.Tag = ctrl.Tag
     End Sub
 
-    Private Sub T9_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub T9_DragDrop(sender As Object, e As DragEventArgs) Handles T9.DragDrop
         Dim ctrl As Label
         ctrl = e.Data.GetData(GetType(Label))
 
@@ -136,7 +136,7 @@ Partial Public Class Verschieben
         T9.BorderStyle = BorderStyle.Fixed3D
         T9.Tag = ctrl.Tag
     End Sub
-    Private Sub T10_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub T10_DragDrop(sender As Object, e As DragEventArgs) Handles T10.DragDrop
         Dim ctrl As Label
         ctrl = e.Data.GetData(GetType(Label))
 
@@ -146,7 +146,7 @@ Partial Public Class Verschieben
         T10.Tag = ctrl.Tag
     End Sub
 
-    Private Sub T11_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub T11_DragDrop(sender As Object, e As DragEventArgs) Handles T11.DragDrop
         Dim ctrl As Label
         ctrl = e.Data.GetData(GetType(Label))
 
@@ -156,7 +156,7 @@ Partial Public Class Verschieben
         T11.Tag = ctrl.Tag
     End Sub
 
-    Private Sub T12_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub T12_DragDrop(sender As Object, e As DragEventArgs) Handles T12.DragDrop
         Dim ctrl As Label
         ctrl = e.Data.GetData(GetType(Label))
 
@@ -166,7 +166,7 @@ Partial Public Class Verschieben
         T12.Tag = ctrl.Tag
     End Sub
 
-    Private Sub T13_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub T13_DragDrop(sender As Object, e As DragEventArgs) Handles T13.DragDrop
         Dim ctrl As Label
         ctrl = e.Data.GetData(GetType(Label))
 
@@ -177,7 +177,7 @@ Partial Public Class Verschieben
 
     End Sub
 
-    Private Sub T14_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub T14_DragDrop(sender As Object, e As DragEventArgs) Handles T14.DragDrop
         Dim ctrl As Label
         ctrl = e.Data.GetData(GetType(Label))
 
@@ -187,7 +187,7 @@ Partial Public Class Verschieben
         T14.Tag = ctrl.Tag
     End Sub
 
-    Private Sub T15_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub T15_DragDrop(sender As Object, e As DragEventArgs) Handles T15.DragDrop
         Dim ctrl As Label
         ctrl = e.Data.GetData(GetType(Label))
 
@@ -199,8 +199,8 @@ Partial Public Class Verschieben
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        ' Button n copies Label n into slot Tn. From then on Button46 uses Label n's Tag for
-        ' position n.
+        ' Button n copies the label on its row ("Spiel n") into slot Tn. From then on Button46
+        ' uses that label's Tag for position n. On rows 8 and 9 that is Label9 and Label8.
         T1.Text = Label1.Text
         T1.BackColor = Label1.BackColor
         T1.BorderStyle = BorderStyle.Fixed3D
@@ -259,21 +259,21 @@ Partial Public Class Verschieben
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
 
 
-        T8.Text = Label8.Text
-        T8.BackColor = Label8.BackColor
+        T8.Text = Label9.Text
+        T8.BackColor = Label9.BackColor
         T8.BorderStyle = BorderStyle.Fixed3D
-        T8.Tag = Label8.Tag
+        T8.Tag = Label9.Tag
     End Sub
 
-    Private Sub Button9_Click(sender As Object, e As EventArgs)
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
 
-        T9.Text = Label9.Text
-        T9.BackColor = Label9.BackColor
+        T9.Text = Label8.Text
+        T9.BackColor = Label8.BackColor
         T9.BorderStyle = BorderStyle.Fixed3D
-        T9.Tag = Label9.Tag
+        T9.Tag = Label8.Tag
     End Sub
 
-    Private Sub Button10_Click(sender As Object, e As EventArgs)
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
 
         T10.Text = Label10.Text
         T10.BackColor = Label10.BackColor
@@ -281,7 +281,7 @@ Partial Public Class Verschieben
         T10.Tag = Label10.Tag
     End Sub
 
-    Private Sub Button11_Click(sender As Object, e As EventArgs)
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
 
         T11.Text = Label11.Text
         T11.BackColor = Label11.BackColor
@@ -289,7 +289,7 @@ Partial Public Class Verschieben
         T11.Tag = Label11.Tag
     End Sub
 
-    Private Sub Button12_Click(sender As Object, e As EventArgs)
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
 
         T12.Text = Label12.Text
         T12.BackColor = Label12.BackColor
@@ -297,7 +297,7 @@ Partial Public Class Verschieben
         T12.Tag = Label12.Tag
     End Sub
 
-    Private Sub Button13_Click(sender As Object, e As EventArgs)
+    Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
 
         T13.Text = Label13.Text
         T13.BackColor = Label13.BackColor
@@ -305,7 +305,7 @@ Partial Public Class Verschieben
         T13.Tag = Label13.Tag
     End Sub
 
-    Private Sub Button14_Click(sender As Object, e As EventArgs)
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
 
         T14.Text = Label14.Text
         T14.BackColor = Label14.BackColor
@@ -313,7 +313,7 @@ Partial Public Class Verschieben
         T14.Tag = Label14.Tag
     End Sub
 
-    Private Sub Button15_Click(sender As Object, e As EventArgs)
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
 
         T15.Text = Label15.Text
         T15.BackColor = Label15.BackColor
@@ -321,7 +321,7 @@ Partial Public Class Verschieben
         T15.Tag = Label15.Tag
     End Sub
 
-    Private Sub Verschieben_Load(sender As Object, e As EventArgs)
+    Private Sub Verschieben_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim i, k As Integer
 
         Dim sTemp As String

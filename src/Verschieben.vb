@@ -60,7 +60,7 @@ Partial Public Class Verschieben
     ''' can read the text, colour and Tag from one object. DoDragDrop does not return until the drop
     ''' or cancel has finished.
     ''' </summary>
-    Private Sub Label1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseDown
         ' Only Copy is offered, so a target that sets any other effect cannot take the drop. The
         ' source label is never changed or removed here.
         Label1.DoDragDrop(Label1, DragDropEffects.Copy)
@@ -69,46 +69,46 @@ Partial Public Class Verschieben
     ''' This works the same way as Label1. Each label passes itself, so the target always receives
     ''' the label that was pressed.
     ''' </summary>
-    Private Sub Label2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label2.MouseDown
         Label2.DoDragDrop(Label2, DragDropEffects.Copy)
     End Sub
-    Private Sub Label3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label3.MouseDown
         Label3.DoDragDrop(Label3, DragDropEffects.Copy)
     End Sub
-    Private Sub Label4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label4.MouseDown
         Label4.DoDragDrop(Label4, DragDropEffects.Copy)
     End Sub
-    Private Sub Label5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label5.MouseDown
         Label5.DoDragDrop(Label5, DragDropEffects.Copy)
     End Sub
-    Private Sub Label6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label6.MouseDown
         Label6.DoDragDrop(Label6, DragDropEffects.Copy)
     End Sub
-    Private Sub Label7_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label7_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label7.MouseDown
         Label7.DoDragDrop(Label7, DragDropEffects.Copy)
     End Sub
-    Private Sub Label8_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label8_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label8.MouseDown
         Label8.DoDragDrop(Label8, DragDropEffects.Copy)
     End Sub
-    Private Sub Label9_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label9_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label9.MouseDown
         Label9.DoDragDrop(Label9, DragDropEffects.Copy)
     End Sub
-    Private Sub Label10_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label10_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label10.MouseDown
         Label10.DoDragDrop(Label10, DragDropEffects.Copy)
     End Sub
-    Private Sub Label11_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label11_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label11.MouseDown
         Label11.DoDragDrop(Label11, DragDropEffects.Copy)
     End Sub
-    Private Sub Label12_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label12_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label12.MouseDown
         Label12.DoDragDrop(Label12, DragDropEffects.Copy)
     End Sub
-    Private Sub Label13_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label13_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label13.MouseDown
         Label13.DoDragDrop(Label13, DragDropEffects.Copy)
     End Sub
-    Private Sub Label14_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label14_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label14.MouseDown
         Label14.DoDragDrop(Label14, DragDropEffects.Copy)
     End Sub
-    Private Sub Label15_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label15_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label15.MouseDown
         Label15.DoDragDrop(Label15, DragDropEffects.Copy)
     End Sub
 
@@ -116,7 +116,7 @@ Partial Public Class Verschieben
     ''' The field accepts only data that carries a Label, which matches what the label MouseDown
     ''' handlers put into the drag.
     ''' </summary>
-    Private Sub T1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T1.DragEnter
 
         ' The check is by type, so a drag carrying any Label object qualifies, whichever label it
         ' came from.
@@ -136,7 +136,7 @@ Partial Public Class Verschieben
     ''' be made in every field's DragEnter and DragDrop together, or a field will accept data its
     ''' drop handler cannot read.
     ''' </summary>
-    Private Sub T2_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T2_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T2.DragEnter
 
         If e.Data.GetDataPresent(GetType(Label)) Then
             e.Effect = DragDropEffects.Copy
@@ -146,7 +146,7 @@ Partial Public Class Verschieben
         End If
 
     End Sub
-    Private Sub T3_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T3_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T3.DragEnter
 
         If e.Data.GetDataPresent(GetType(Label)) Then
             e.Effect = DragDropEffects.Copy
@@ -156,7 +156,7 @@ Partial Public Class Verschieben
         End If
 
     End Sub
-    Private Sub T4_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T4_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T4.DragEnter
 
         If e.Data.GetDataPresent(GetType(Label)) Then
             e.Effect = DragDropEffects.Copy
@@ -166,7 +166,7 @@ Partial Public Class Verschieben
         End If
 
     End Sub
-    Private Sub T5_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T5_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T5.DragEnter
 
         If e.Data.GetDataPresent(GetType(Label)) Then
             e.Effect = DragDropEffects.Copy
@@ -176,7 +176,7 @@ Partial Public Class Verschieben
         End If
 
     End Sub
-    Private Sub T6_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T6_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T6.DragEnter
 
         If e.Data.GetDataPresent(GetType(Label)) Then
             e.Effect = DragDropEffects.Copy
@@ -186,7 +186,7 @@ Partial Public Class Verschieben
         End If
 
     End Sub
-    Private Sub T7_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T7_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T7.DragEnter
 
         If e.Data.GetDataPresent(GetType(Label)) Then
             e.Effect = DragDropEffects.Copy
@@ -196,7 +196,7 @@ Partial Public Class Verschieben
         End If
 
     End Sub
-    Private Sub T8_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T8_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T8.DragEnter
 
         If e.Data.GetDataPresent(GetType(Label)) Then
             e.Effect = DragDropEffects.Copy
@@ -206,7 +206,7 @@ Partial Public Class Verschieben
         End If
 
     End Sub
-    Private Sub T9_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T9_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T9.DragEnter
 
         If e.Data.GetDataPresent(GetType(Label)) Then
             e.Effect = DragDropEffects.Copy
@@ -216,7 +216,7 @@ Partial Public Class Verschieben
         End If
 
     End Sub
-    Private Sub T10_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T10_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T10.DragEnter
 
         If e.Data.GetDataPresent(GetType(Label)) Then
             e.Effect = DragDropEffects.Copy
@@ -226,7 +226,7 @@ Partial Public Class Verschieben
         End If
 
     End Sub
-    Private Sub T11_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T11_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T11.DragEnter
 
         If e.Data.GetDataPresent(GetType(Label)) Then
             e.Effect = DragDropEffects.Copy
@@ -236,7 +236,7 @@ Partial Public Class Verschieben
         End If
 
     End Sub
-    Private Sub T12_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T12_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T12.DragEnter
 
         If e.Data.GetDataPresent(GetType(Label)) Then
             e.Effect = DragDropEffects.Copy
@@ -246,7 +246,7 @@ Partial Public Class Verschieben
         End If
 
     End Sub
-    Private Sub T13_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T13_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T13.DragEnter
 
         If e.Data.GetDataPresent(GetType(Label)) Then
             e.Effect = DragDropEffects.Copy
@@ -257,7 +257,7 @@ Partial Public Class Verschieben
 
     End Sub
 
-    Private Sub T14_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T14_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T14.DragEnter
 
         If e.Data.GetDataPresent(GetType(Label)) Then
             e.Effect = DragDropEffects.Copy
@@ -268,7 +268,7 @@ Partial Public Class Verschieben
 
     End Sub
 
-    Private Sub T15_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T15_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T15.DragEnter
 
         If e.Data.GetDataPresent(GetType(Label)) Then
             e.Effect = DragDropEffects.Copy
@@ -283,7 +283,7 @@ Partial Public Class Verschieben
     ''' Copies the dragged label's text, colour and Tag onto the field, replacing whatever an
     ''' earlier drop left there.
     ''' </summary>
-    Private Sub T1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T1.DragDrop
 
         Dim lbl As Label
 
@@ -304,7 +304,7 @@ Partial Public Class Verschieben
     ''' <summary>
     ''' Same steps as T1_DragDrop, writing to T2.
     ''' </summary>
-    Private Sub T2_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T2_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T2.DragDrop
 
         Dim lbl As Label
 
@@ -315,7 +315,7 @@ Partial Public Class Verschieben
         T2.Tag = lbl.Tag
     End Sub
 
-    Private Sub T3_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T3_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T3.DragDrop
 
         Dim lbl As Label
 
@@ -326,7 +326,7 @@ Partial Public Class Verschieben
         T3.Tag = lbl.Tag
     End Sub
 
-    Private Sub T4_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T4_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T4.DragDrop
 
         Dim lbl As Label
 
@@ -337,7 +337,7 @@ Partial Public Class Verschieben
         T4.Tag = lbl.Tag
     End Sub
 
-    Private Sub T5_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub T5_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles T5.DragDrop
 
         Dim lbl As Label
 
