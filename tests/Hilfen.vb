@@ -8,9 +8,7 @@ Public Module Hilfen
     ''' <summary>Closes every open form, opens the start form and presses the entry with this caption;
     ''' returns the form named FormName that it opened.</summary>
     Public Function Oeffnen(Beschriftung As String, Optional FormName As String = Nothing) As Form
-        For Each Fenster In Application.OpenForms.Cast(Of Form)().ToList()
-            Fenster.Close()
-        Next
+        AlleSchliessen()
         Dim Start As New Hauptfenster()
         Start.Show()
         Dim Knopf = Start.FlowLayoutPanel1.Controls.OfType(Of Button)().Single(Function(b) b.Text = Beschriftung)
@@ -18,6 +16,12 @@ Public Module Hilfen
         If FormName Is Nothing Then Return Nothing
         Return Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Name = FormName)
     End Function
+
+    Public Sub AlleSchliessen()
+        For Each Fenster In Application.OpenForms.Cast(Of Form)().ToList()
+            Fenster.Close()
+        Next
+    End Sub
 
     ''' <summary>Runs Aktion, closes each message box it shows and returns their captions and texts.</summary>
     Public Function Meldungen(Aktion As Action) As List(Of String)

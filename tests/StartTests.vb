@@ -5,6 +5,7 @@ Public Class StartTests
         Autoload = True
         Autoloadsystem = ""
         AnzahlZiehungen13D = 1 ' StatistikSortierung lists loaded draws and needs at least one
+        AlleSchliessen()
         Dim Start As New Hauptfenster()
         Start.Show()
         For Each Knopf In Start.FlowLayoutPanel1.Controls.OfType(Of Button)().ToList()
