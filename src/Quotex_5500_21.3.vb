@@ -38,8 +38,8 @@ Partial Public Class Quotex_5500_21
             If RadioButton4.Checked = True Then qx = [Global].OrtEigeneDateien + "Daten\" + "Quotex2.txt"
             If RadioButton2.Checked = True Then qx = [Global].OrtEigeneDateien + "Daten\" + "Quotex3.txt"
             If RadioButton3.Checked = True Then qx = [Global].OrtEigeneDateien + "Daten\" + "Quotex4.txt"
-            ' FileMode.Create empties an existing file or makes a new one. A missing Daten folder
-            ' raises an exception that ends in the message below.
+            ' FileMode.Create empties an existing file or makes a new one.
+            IO.Directory.CreateDirectory([Global].OrtEigeneDateien + "Daten\")
             Dim FileToOpen5 As FileStream = New System.IO.FileStream(qx, System.IO.FileMode.Create, System.IO.FileAccess.Write)
             Dim sw As StreamWriter = New StreamWriter(FileToOpen5)
 

@@ -1,7 +1,7 @@
 Partial Public Class Tippschein_Einstellungen
     Inherits System.Windows.Forms.Form
 
-    Dim wert(), Vertikalpixel(), Horizontalpixel() As Integer
+    Dim wert(119), Vertikalpixel(28), Horizontalpixel(77) As Integer
 
     Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
     Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
