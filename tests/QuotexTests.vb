@@ -12,9 +12,6 @@ Public Class QuotexTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         OrtEigeneDateien = AlterOrt
-        For Each Fenster In Application.OpenForms.Cast(Of Form)().ToList()
-            Fenster.Close()
-        Next
     End Sub
 
     Private Sub SystemLaden()
