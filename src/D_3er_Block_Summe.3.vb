@@ -347,11 +347,11 @@ Partial Public Class D_3er_Block_Summe
 
             '2er Block mit Trendball
             If CheckBox4.Checked = True Then
-                ' Pair n uses k1 = 10*n, so the flag for a pattern is TB(10*n + code). That gives
-                ' indices 11 to 69, which do not overlap the 101 to 427 range of the 3er
-                ' trendball. Both checks can share TB.
+                ' Pair n uses k1 = 490 + 10*n, so the flag for a pattern is TB(490 + 10*n + code),
+                ' the Tags 501 to 559 of the boxes. They do not overlap the 101 to 427 range of the
+                ' 3er trendball. Both checks can share TB.
                 z0 = 0
-                k1 = 0
+                k1 = 490
                 g = 1
                 Do
                     k1 = k1 + 10
@@ -564,10 +564,10 @@ Partial Public Class D_3er_Block_Summe
             '2er Block + Trendball ab 1
             If CheckBox8.Checked = True Then
                 z0 = 0
-                k1 = 0
-                ' The shifted pairs take their flags from TB2_, not TB. Pair n uses TB2_(10*n +
-                ' code), indices 11 to 69. All nine indices are read every pass, because And does
-                ' not short-circuit.
+                k1 = 490
+                ' The shifted pairs take their flags from TB2_, not TB. Pair n uses TB2_(490 + 10*n
+                ' + code), the Tags 501 to 559. All nine indices are read every pass, because And
+                ' does not short-circuit.
                 g = 2
                 Do
                     k1 = k1 + 10
