@@ -90,8 +90,8 @@ Partial Public Class D_3er_Block_Summe
 
     ''' <summary>
     ''' Applies only the Einzelpositionen tab: each row's position sums must lie in the six ranges,
-    ''' and a row is kept only while the 1+0, 1+2 and 0+2 sums of all kept rows added together stay
-    ''' within NumericUpDown23, 29 and 31 (Gesamt System).
+    ''' and the 1+0, 1+2 and 0+2 sums added up over all kept rows must stay within NumericUpDown23,
+    ''' 29 and 31 (Gesamt System); a row that would pass one of these is left out, the next is tried.
     ''' </summary>
     Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
         Dim a, g, h, s10, s12, s02 As Integer
