@@ -2,7 +2,6 @@ Imports System.IO
 Imports System.Drawing
 
 Public Class DreierBlockTests
-    Implements IDisposable
 
     Private Const A = "1 1 1 0 0 0 2 2 2 1 0 2 1 ", B = "0 0 0 1 1 1 2 2 2 0 1 2 0 ", C = "1 0 1 1 1 1 0 0 0 0 0 0 2 "
     Private ReadOnly Datei As String = OrtEigeneDateien + "Daten\3er_Block_Summe.txt"
@@ -18,12 +17,6 @@ Public Class DreierBlockTests
         Meldungen(Sub() Oeffnen("System laden", "laden"))
         Return Oeffnen("3er Block Summe", "D_3er_Block_Summe")
     End Function
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each Fenster In Application.OpenForms.Cast(Of Form)().ToList()
-            Fenster.Close()
-        Next
-    End Sub
 
     ''' <summary>Presses a button after showing its tab, as the user would.</summary>
     Private Shared Sub Druecke(Knopf As Button)
