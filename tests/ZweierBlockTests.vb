@@ -1,5 +1,4 @@
 Public Class ZweierBlockTests
-    Implements IDisposable
 
     ' Block sums (left/right) of the rows, from the row buttons' captions:
     ' 1021021021021: 2er Block Summe 31/31, Kylau 31/29
@@ -17,14 +16,6 @@ Public Class ZweierBlockTests
         Oeffnen("System laden", "laden")
         Return Oeffnen(Beschriftung, FormName)
     End Function
-
-    ''' <summary>Closes the forms a test leaves open, so that a later press of their start entry
-    ''' (default instance) opens a window again.</summary>
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each Fenster In Application.OpenForms.Cast(Of Form)().ToList()
-            Fenster.Close()
-        Next
-    End Sub
 
     Private Sub Klicken(Marke As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Marke, {EventArgs.Empty})
