@@ -6,8 +6,8 @@ Partial Public Class Garantietabelle
     ''' 15). The second is the tip value itself (0, 1 or 2), not a position, so column 0 holds the
     ''' draw count.
     ''' </summary>
-    Private imz(,) As Integer
-    Private im(,) As Byte
+    Private imz(15, 2) As Integer
+    Private im(15, 2) As Byte
 
     Private ABank, AZweiwege, ADreiwege As Integer
     Private Anzahl1, Anzahl0, Anzahl2 As Integer
@@ -21,7 +21,7 @@ Partial Public Class Garantietabelle
     ''' <summary>
     ''' Indexed by match number from 1. Only entries 1 to SystemZahl are reset before counting.
     ''' </summary>
-    Private A0er(), A1er(), A2er() As Integer
+    Private A0er(15), A1er(15), A2er(15) As Integer
     Private ATipp1er, ATipp0er, ATipp2er As Integer
     Private AnzahlHTMLReihen As Integer
 
@@ -89,7 +89,7 @@ Partial Public Class Garantietabelle
     ''' Counts tips per match and per row, lists the first rows, and classifies every match as
     ''' banker, two-way or three-way. All results go into the text boxes.
     ''' </summary>
-    Private Sub Gewinnermittlung_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Gewinnermittlung_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim RT, i, j As Integer
         Dim T As String
 
@@ -271,7 +271,7 @@ Partial Public Class Garantietabelle
     ''' SystemZahl. The two handlers carry the same steps, so a change to one has to be made in
     ''' both.
     ''' </summary>
-    Private Sub aktualisieren_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub aktualisieren_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles aktualisieren.Click
         Dim RT, i, j As Integer
         Dim T As String
 
@@ -435,7 +435,7 @@ Partial Public Class Garantietabelle
         If ATipp2max <> 0 Then TextBox71.Text = (ATipp2max + 1).ToString Else TextBox71.Text = 0
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim HTMLDateiname As String
 
         ' GetPath() is joined to the file name without a separator, so its result has to end in

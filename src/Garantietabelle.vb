@@ -1,7 +1,7 @@
 Partial Public Class Garantietabelle
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click
         Dim pp, zz, i20, i, i2, i3, r, z1, l, c7, z6, z7, z4, z5, z2, z3 As Integer
         Try
 
@@ -20,9 +20,6 @@ Partial Public Class Garantietabelle
             ' match. There is room for 1,500,000 outcomes after filtering. Unfiltered, 12 matches
             ' fit (3^12 = 531,441) but 13 do not (3^13 = 1,594,323).
             ReDim Tippreihen2(1500000, 15)
-            ' Row 1, column 0 of the tip rows carries the number of matches. Every loop below runs
-            ' from 1 to this value.
-            SystemZahl = Tippreihen(1, 0)
 
             For i = 1 To SystemZahl 'ändert sich L[1,3]  und L[1,4] so wird dies örtlich geändert und kann auch 1 und mehr sein 
 

@@ -398,6 +398,7 @@ Public Class Kombinationen
 
         Cursor.Current = Cursors.WaitCursor
 
+        ReDim ze(13, 2) : ReDim zp(12, 2, 13, 2) : ReDim zd(11, 2, 12, 2, 13, 2)
         For sp = 1 To AnzahlReihen
 
             For sp1 = 1 To 13
