@@ -1,0 +1,150 @@
+Imports System.IO
+
+Public Class GarantietabelleTests
+
+    ''' <summary>Loads the 27-row system through laden: matches 1-10 "1", matches 11-13 every combination.</summary>
+    Private Shared Sub System27Laden()
+        Dim Reihen As New List(Of String)
+        For Each a11 In "102"
+            For Each a12 In "102"
+                For Each a13 In "102"
+                    Reihen.Add("1111111111" & a11 & a12 & a13)
+                Next
+            Next
+        Next
+        Autoload = True
+        Autoloadsystem = ToJDatei(13, Reihen.ToArray())
+        Oeffnen("System laden", "laden")
+    End Sub
+
+    Private Shared Function Feld(Fenster As Form, Name As String) As String
+        Return Fenster.Controls(Name).Text
+    End Function
+
+    <Fact>
+    Public Sub Garantietabelle_AnalysiertDasSystem_BeimOeffnenUndAktualisieren()
+        System27Laden()
+        Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
+        Assert.Equal({"27", "10", "0", "3"}, {"TextBox17", "TextBox16", "TextBox63", "TextBox64"}.Select(Function(n) Feld(Fenster, n)))
+        Assert.Equal({"27", "0", "0", "9", "9", "9"}, {"TextBox18", "TextBox19", "TextBox20", "TextBox54", "TextBox55", "TextBox56"}.Select(Function(n) Feld(Fenster, n)))
+        Assert.Equal({"10", "13", "0", "3", "0", "3", "13"}, {"TextBox65", "TextBox66", "TextBox67", "TextBox68", "TextBox69", "TextBox70", "TextBox73"}.Select(Function(n) Feld(Fenster, n)))
+        Assert.Equal(27, Fenster.ListBox1.Items.Count)
+
+        AnzahlReihen = 1
+        Fenster.aktualisieren.PerformClick()
+        Assert.Equal({"1", "13", "0", "0"}, {"TextBox17", "TextBox16", "TextBox63", "TextBox64"}.Select(Function(n) Feld(Fenster, n)))
+    End Sub
+
+    <Fact>
+    Public Sub Garantietabelle_PrueftJedesGetippteErgebnis_MitDemGeladenenSystem()
+        System27Laden()
+        Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
+        Fenster.RadioButton8.Checked = True
+        Assert.Empty(Meldungen(Sub() Fenster.Button46.PerformClick()))
+        Assert.Equal("27", Fenster.TextBox74.Text)
+        Assert.Equal(13, CInt(SystemZahl))
+        ' Every outcome is hit 13 times by one row, 12 times by 6, 11 times by 12 and 10 times by 8.
+        Assert.Equal({"1", "6", "12", "8", "27", "100"}, Fenster.ListView1.Items.Cast(Of ListViewItem).Single().SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))
+        Assert.Equal({"27", "0", "0", "0"}, Fenster.ListView2.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))
+        Assert.Equal("100%", Fenster.ListView2.Items(1).Text)
+    End Sub
+
+    <Fact>
+    Public Sub Garantietabelle_GrenzenDerAnzahlen_LassenNurPassendeErgebnisseZu()
+        System27Laden()
+        Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
+        Fenster.RadioButton3.Checked = True
+        Assert.Empty(Meldungen(Sub() Fenster.Button46.PerformClick()))
+        ' 10 to 13 ones, at most 3 draws and 3 away wins: 2288 + 312 + 26 + 1 outcomes of 13 matches.
+        Assert.Equal("2627", Fenster.TextBox74.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Garantietabelle_HtmlReport_SchreibtDieTabelleNebenDasProgramm()
+        System27Laden()
+        Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
+        Fenster.RadioButton8.Checked = True
+        Fenster.Button46.PerformClick()
+        Dim Datei = GetPath() & "Garantietabelle.htm"
+        File.Delete(Datei)
+        Meldungen(Sub() Fenster.Button1.PerformClick())
+        Dim Text = File.ReadAllText(Datei)
+        Assert.Contains("Report von Mivovel V10", Text)
+        Assert.Contains("<td>27</td>", Text)
+        Assert.Contains("<td>100%</td>", Text)
+    End Sub
+
+    <Fact>
+    Public Sub Kombinationen_DatenBerechnen_ZaehltBeimZweitenKlickNichtDoppelt()
+        System27Laden()
+        Dim Fenster = CType(Oeffnen("Kombinationen", "Kombinationen"), Kombinationen)
+        Fenster.Button4.PerformClick()
+        Fenster.Button4.PerformClick()
+        Assert.Equal("System mit 27 berechnet", Fenster.TextBox3.Text)
+        Fenster.Button2.PerformClick()
+        Dim Punkte = Fenster.Chart2.Series(0).Points
+        Assert.Equal(39, Punkte.Count)
+        Assert.Equal({27.0, 0, 0, 9, 9, 9}, {Punkte(1), Punkte(0), Punkte(2), Punkte(30), Punkte(31), Punkte(38)}.Select(Function(p) p.YValues(0)))
+        Assert.Equal("1/1", Punkte(1).AxisLabel)
+        Assert.Equal("Die 1er Kombination :13/2 ist 9 mal vorhanden.", Punkte(38).ToolTip)
+    End Sub
+
+    <Fact>
+    Public Sub Kombinationen_OhneSystem_MeldetEsUndBleibtGesperrt()
+        AnzahlReihen = 0
+        Dim Fenster = CType(Oeffnen("Kombinationen", "Kombinationen"), Kombinationen)
+        Assert.Equal({"Information: kein System zur Berechnunge vorhanden!"}, Meldungen(Sub() Fenster.Button4.PerformClick()))
+        Assert.False(Fenster.Button2.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub Kombinationen_DreierHaeufigkeit_ZeigtDieHaeufigstenBeimBlaettern()
+        System27Laden()
+        Dim Fenster = CType(Oeffnen("Kombinationen", "Kombinationen"), Kombinationen)
+        Fenster.Button4.PerformClick()
+        Fenster.Button7.PerformClick()
+        Assert.Equal("7722", Fenster.TextBox6.Text)
+        Fenster.HScrollBar1.Value = 7702
+        GetType(ScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Fenster.HScrollBar1, {New ScrollEventArgs(ScrollEventType.ThumbPosition, 7702)})
+        Dim Punkte = Fenster.Chart2.Series(0).Points
+        Assert.Equal(21, Punkte.Count)
+        Assert.All(Punkte, Sub(p) Assert.Equal(27.0, p.YValues(0)))
+        Assert.Equal("8/1_9/1_10/1", Punkte(20).AxisLabel)
+        Assert.Equal("Nummer: 8/1_9/1_10/1 Wert:27  -7722", Punkte(20).ToolTip)
+    End Sub
+
+    <Fact>
+    Public Sub Kombinationen_DrS_SchreibtDieDreierMitRangInDieGewaehlteDatei()
+        System27Laden()
+        Dim Fenster = CType(Oeffnen("Kombinationen", "Kombinationen"), Kombinationen)
+        Fenster.Button4.PerformClick()
+        Fenster.Button7.PerformClick()
+        Dim Datei = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
+        SpeichernUnter(Datei, Sub() Fenster.Button1.PerformClick())
+        Dim Zeilen = File.ReadAllLines(Datei)
+        Assert.Equal(7722, Zeilen.Length)
+        Assert.Equal("1/0_2/0_3/0,1", Zeilen(0))
+        Assert.Equal("8/1_9/1_10/1,7722", Zeilen(7721))
+    End Sub
+
+    ''' <summary>Runs Aktion and answers the save dialog it opens with the file Pfad.</summary>
+    Private Shared Sub SpeichernUnter(Pfad As String, Aktion As Action)
+        Dim Uhr As New Timer With {.Interval = 100}
+        Dim Takte = 0
+        AddHandler Uhr.Tick, Sub()
+                                 Dim Dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.GetType().Name = "DialogForm")
+                                 If Dialog Is Nothing Then Return
+                                 Takte += 1
+                                 If Takte < 3 Then Return
+                                 Dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Pfad
+                                 Dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+                             End Sub
+        Uhr.Start()
+        Try
+            Aktion()
+        Finally
+            Uhr.Stop()
+        End Try
+    End Sub
+
+End Class
