@@ -1,14 +1,6 @@
 Imports System.IO
 
 Public Class GarantietabelleTests
-    Implements IDisposable
-
-    ''' <summary>Closes the forms a test left open, so the next test's start form opens them anew.</summary>
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each Fenster In Application.OpenForms.Cast(Of Form)().ToList()
-            Fenster.Close()
-        Next
-    End Sub
 
     ''' <summary>Loads the 27-row system through laden: matches 1-10 "1", matches 11-13 every combination.</summary>
     Private Shared Sub System27Laden()
