@@ -36,6 +36,7 @@ Public Class Hauptfenster
         Eintrag("Totogol Tippumbau", Sub() Totogol_Tippumbau.Show())
         Eintrag("Spiele verschieben", Sub() Verschieben.Show())
         Eintrag("Lotto zu Toto", Sub() Lotto_to_Toto.Show())
+        Eintrag("Programm-Update", Sub() Totoupdater.Show())
 
         If My.Application.CommandLineArgs.Count > 0 AndAlso My.Application.CommandLineArgs(0).EndsWith(".ToJ", StringComparison.OrdinalIgnoreCase) Then
             Autoload = True

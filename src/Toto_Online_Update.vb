@@ -154,7 +154,7 @@ Public Class Toto_Online_Update
                 If (System.IO.File.Exists(OrtEigeneDateien & "toto13" & Jahr_aktuell.ToString & ".txt") And RadioButton2.Checked = True) Then
                     ' The target file must be removed before the rename, because RenameFile throws
                     ' when a file of that name exists.
-                    My.Computer.FileSystem.DeleteFile(OrtEigeneDateien & "toto13" & Jahr_aktuell.ToString & ".txt", UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
+                    System.IO.File.Delete(OrtEigeneDateien & "toto13" & Jahr_aktuell.ToString & ".txt")
                 End If
             Catch ex As Exception
                 MessageBox.Show("Fehler beim löschen der Datei " & OrtEigeneDateien & "toto13" & Jahr_aktuell.ToString & ".txt   " + ex.Message, "Löschen Fehler", MessageBoxButtons.OK)
@@ -366,6 +366,9 @@ Public Class Toto_Online_Update
 
         Cursor.Current = Cursors.WaitCursor
 
+        If Not System.IO.Directory.Exists(OrtEigeneDateien) Then
+            System.IO.Directory.CreateDirectory(OrtEigeneDateien)
+        End If
 
         TextBox1.Text = "update läuft... bitte warten" & vbCrLf
 
@@ -384,7 +387,7 @@ Public Class Toto_Online_Update
         Try
             Try
                 If (System.IO.File.Exists(OrtEigeneDateien & "toto13" & Jahr_update.ToString & ".zip")) Then
-                    My.Computer.FileSystem.DeleteFile(OrtEigeneDateien & "toto13" & Jahr_update.ToString & ".zip", UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
+                    System.IO.File.Delete(OrtEigeneDateien & "toto13" & Jahr_update.ToString & ".zip")
                 End If
             Catch ex As Exception
                 MessageBox.Show("Fehler beim löschen der Datei " & OrtEigeneDateien & "toto13" & Jahr_update.ToString & ".zip    " + ex.Message, "Löschen Fehler", MessageBoxButtons.OK)
@@ -420,7 +423,7 @@ Public Class Toto_Online_Update
                 ' Under RadioButton1 the year file is deleted before extraction, so an entry of
                 ' the same name can be extracted.
                 If (System.IO.File.Exists(OrtEigeneDateien & "toto13" & Jahr_update.ToString & ".txt") And RadioButton1.Checked = True) Then
-                    My.Computer.FileSystem.DeleteFile(OrtEigeneDateien & "toto13" & Jahr_update.ToString & ".txt", UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
+                    System.IO.File.Delete(OrtEigeneDateien & "toto13" & Jahr_update.ToString & ".txt")
                 End If
             Catch ex As Exception
                 MessageBox.Show("Fehler beim löschen der Datei " & OrtEigeneDateien & "toto13" & Jahr_update.ToString & ".txt   " + ex.Message, "Löschen Fehler", MessageBoxButtons.OK)
@@ -441,7 +444,7 @@ Public Class Toto_Online_Update
 
         Try
             If (System.IO.File.Exists(OrtEigeneDateien & "toto13" & Jahr_update.ToString & ".txt") And RadioButton2.Checked = True) Then
-                My.Computer.FileSystem.DeleteFile(OrtEigeneDateien & "toto13" & Jahr_update.ToString & ".txt", UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
+                System.IO.File.Delete(OrtEigeneDateien & "toto13" & Jahr_update.ToString & ".txt")
             End If
         Catch ex As Exception
             MessageBox.Show("Fehler beim löschen der Datei " & OrtEigeneDateien & "toto13" & Jahr_update.ToString & ".txt   " + ex.Message, "Löschen Fehler", MessageBoxButtons.OK)
