@@ -38,6 +38,7 @@ Public Class Hauptfenster
         Eintrag("Lotto zu Toto", Sub() Lotto_to_Toto.Show())
         Eintrag("Garantietabelle", Sub() Garantietabelle.Show())
         Eintrag("Kombinationen", Sub() Kombinationen.Show())
+        Eintrag("Programm-Update", Sub() Totoupdater.Show())
 
         If My.Application.CommandLineArgs.Count > 0 AndAlso My.Application.CommandLineArgs(0).EndsWith(".ToJ", StringComparison.OrdinalIgnoreCase) Then
             Autoload = True
