@@ -9,6 +9,21 @@ Partial Public Class Zweier_Block_Summe
     Private ReadOnly Block2(,) As Integer = {{1, 0}, {2, 4}, {3, 5}, {6, 8}, {7, 9}, {10, 12}, {11, 13}}
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Berechnen(Me, Block1, Block2)
+    End Sub
+
+    ''' <summary>
+    ''' The filter of both 2er block forms (the Kylau form pairs other matches): a row is kept when
+    ''' each block's sum lies in its range and differs from the ticked "Summe aussondern" values, and
+    ''' no red field shows its pattern. The two forms name their controls alike.
+    ''' </summary>
+    Friend Shared Sub Berechnen(Fenster As Form, Block1(,) As Integer, Block2(,) As Integer)
+        Dim Zahl = Function(Name As String) CType(FindControl(Name, Fenster), NumericUpDown).Value
+        Dim Haken = Function(Name As String) CType(FindControl(Name, Fenster), CheckBox).Checked
+        Dim ListBox2 = CType(FindControl("ListBox2", Fenster), ListBox)
+        Dim von1 = Zahl("NumericUpDown1"), bis1 = Zahl("NumericUpDown2"), aus1 = Zahl("NumericUpDown3"), aus2 = Zahl("NumericUpDown4")
+        Dim von2 = Zahl("NumericUpDown2_3"), bis2 = Zahl("NumericUpDown2_4"), aus3 = Zahl("NumericUpDown5"), aus4 = Zahl("NumericUpDown6")
+        Dim mit1 = Haken("CheckBox1"), mit2 = Haken("CheckBox2"), mit3 = Haken("CheckBox3"), mit4 = Haken("CheckBox4")
         Dim a, g, h, k, z0, z1 As Integer
         Dim ztextsum As String
         Cursor.Current = Cursors.WaitCursor
@@ -20,25 +35,25 @@ Partial Public Class Zweier_Block_Summe
             'linker Block
             z0 = 0
             z1 = Blocksumme(a, Block1, TB, z0)
-            If z1 < NumericUpDown1.Value Or z1 > NumericUpDown2.Value Then
+            If z1 < von1 Or z1 > bis1 Then
                 k = k + 1
             End If
-            If CheckBox1.Checked = True And z1 = NumericUpDown3.Value Then
+            If mit1 And z1 = aus1 Then
                 k = k + 1
             End If
-            If CheckBox2.Checked = True And z1 = NumericUpDown4.Value Then
+            If mit2 And z1 = aus2 Then
                 k = k + 1
             End If
 
             'rechter Block
             z1 = Blocksumme(a, Block2, TB2_, z0)
-            If z1 < NumericUpDown2_3.Value Or z1 > NumericUpDown2_4.Value Then
+            If z1 < von2 Or z1 > bis2 Then
                 k = k + 1
             End If
-            If CheckBox3.Checked = True And z1 = NumericUpDown5.Value Then
+            If mit3 And z1 = aus3 Then
                 k = k + 1
             End If
-            If CheckBox4.Checked = True And z1 = NumericUpDown6.Value Then
+            If mit4 And z1 = aus4 Then
                 k = k + 1
             End If
 
@@ -64,12 +79,12 @@ Partial Public Class Zweier_Block_Summe
             End If
         Next
         AnzahlReihen2 = h
-        TBAnzahlReihen2.Text = AnzahlReihen2.ToString
+        FindControl("TBAnzahlReihen2", Fenster).Text = AnzahlReihen2.ToString
         Cursor.Current = Cursors.Default
 
         If registriert_CB(4) = False Then
             AnzahlReihen2 = 0
-            TextBox353.Visible = True
+            FindControl("TextBox353", Fenster).Visible = True
         End If
     End Sub
 
