@@ -55,7 +55,7 @@ Public Class K_Spezial6_12erGrundtipp
             Dim myStore As IsolatedStorageFile
             myStore = IsolatedStorageFile.GetUserStoreForAssembly()
 
-            Dim myStream As New IsolatedStorageFileStream("Tippfolgen.dat", FileMode.Create, myStore)
+            Dim myStream As New IsolatedStorageFileStream("12erGrundtipp.dat", FileMode.Create, myStore)
             Dim reader As New BinaryWriter(myStream)
 
 

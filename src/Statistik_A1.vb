@@ -46,6 +46,11 @@ Public Class Statistik_A1
     Private Sub Statistik_A1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Without the file, the fields keep their designer defaults.
         If (File.Exists(GetPath() + "NeuroDaten\Funktion106.bin")) Then
+            Dim r = New BinaryReader(New FileStream(GetPath() + "NeuroDaten\Funktion106.bin", FileMode.Open))
+            For i = 1 To 6
+                FN(106, i) = r.ReadInt32
+            Next
+            r.Close()
 
             NumericUpDown1.Value = FN(106, 1)
             NumericUpDown2.Value = FN(106, 2)
@@ -64,6 +69,7 @@ Public Class Statistik_A1
         Dim h As Integer
         Try
             Dim FN106 = GetPath() + "NeuroDaten\Funktion106.bin"
+            Directory.CreateDirectory(GetPath() + "NeuroDaten")
             Dim fs = New FileStream(FN106, FileMode.Create)
             Dim w = New BinaryWriter(fs)
             ' Writes six 4-byte integers, 24 bytes in all, as low and high limits for single,

@@ -19,8 +19,8 @@ Public Class Tippfolge
             m = 0
             For j = 1 To SystemZahl - 1
                 ' m counts equal neighbour pairs, so a run of length L ends with m = L - 1 and is
-                ' checked when the run breaks. With the default bis of 10, ten 1s in a row pass
-                ' and eleven are rejected.
+                ' checked when the run breaks or the row ends. With the default bis of 10, ten 1s
+                ' in a row pass and eleven are rejected.
                 If Tippreihen(i, j) = 1 And Tippreihen(i, j + 1) = 1 Then
                     m = m + 1
                 Else
@@ -30,6 +30,9 @@ Public Class Tippfolge
                     m = 0
                 End If
             Next
+            If m >= Me.NumericUpDown2.Value Then
+                k = 1
+            End If
 
             m = 0
             For j = 1 To SystemZahl - 1
@@ -44,6 +47,9 @@ Public Class Tippfolge
                     m = 0
                 End If
             Next
+            If m >= Me.NumericUpDown4.Value Then
+                k = 1
+            End If
 
             m = 0
             For j = 1 To SystemZahl - 1
@@ -56,6 +62,9 @@ Public Class Tippfolge
                     m = 0
                 End If
             Next
+            If m >= Me.NumericUpDown6.Value Then
+                k = 1
+            End If
 
 
             ' Any von above 0 rejects a run of length one, at the first position or between two
