@@ -1,6 +1,7 @@
 Imports System.IO
 
 Public Class FilterTests
+    Implements IDisposable
 
     Private Const Lizenz As String = "Information: Diese Funktion ist in dieser Version, nur zu Testzwecken. Wenn Ihnen diese Funktion gefällt können Sie diese gerne dazubuchen."
 
@@ -16,6 +17,13 @@ Public Class FilterTests
         Oeffnen("System laden", "laden")
         Return CType(Oeffnen(Beschriftung, GetType(T).Name), T)
     End Function
+
+    ''' <summary>Closes the screens a test leaves open, so that StartTests sees each one open anew.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each Fenster In Application.OpenForms.Cast(Of Form)().ToList()
+            Fenster.Close()
+        Next
+    End Sub
 
     <Fact>
     Public Sub Tippbild_LaesstAngekreuzteBilderWeg()
