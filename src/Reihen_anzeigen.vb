@@ -22,6 +22,7 @@ Public Class Reihen_anzeigen
         Dim item As New ListViewItem
         Dim zaehler As Integer
         zaehler = 0
+        ListView1.Items.Clear()
 
         ' The loop counter is the shared [Global].i, so after the loop it holds AnzahlReihen2 + 1
         ' for any later reader.

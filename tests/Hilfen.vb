@@ -61,4 +61,42 @@ Public Module Hilfen
         Return Pfad
     End Function
 
+    ''' <summary>Like Meldungen, but answers each file dialog that Aktion opens: it types the folder of Dateien and
+    ''' presses OK (the dialog opens that folder), then types Dateien (several at once for a multi-select
+    ''' dialog) and presses OK. What the dialog shows or throws is returned too, and a dialog left open is
+    ''' cancelled. One timer serves all, so no message-box timer can cancel a file dialog first.</summary>
+    Public Function MitDateien(Aktion As Action, ParamArray Dateien() As String) As List(Of String)
+        Dim Texte As New List(Of String)
+        Dim Uhr As New Timer With {.Interval = 50}
+        AddHandler Uhr.Tick, Sub()
+                                 For Each Fenster In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Tag Is Nothing).ToList()
+                                     If Fenster.GetType().Name <> "DialogForm" Then
+                                         Texte.Add(Fenster.Text & ": " & CStr(Fenster.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(Fenster)))
+                                         Fenster.Close()
+                                         Continue For
+                                     End If
+                                     Fenster.Tag = Dateien
+                                     Dim Name = Fenster.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                                     Fenster.BeginInvoke(Sub()
+                                                            Try
+                                                                For Each Eingabe In {Path.GetDirectoryName(Dateien(0)), If(Dateien.Length = 1, Dateien(0), String.Join(" ", Dateien.Select(Function(d) """" & d & """")))}
+                                                                    Name.Text = Eingabe
+                                                                    CType(Fenster.AcceptButton, Button).PerformClick()
+                                                                Next
+                                                            Catch Fehler As Exception
+                                                                Texte.Add(Fenster.Text & ": " & Fehler.Message)
+                                                            End Try
+                                                            If Fenster.DialogResult <> System.Windows.Forms.DialogResult.OK Then Fenster.Close()
+                                                        End Sub)
+                                 Next
+                             End Sub
+        Uhr.Start()
+        Try
+            Aktion()
+        Finally
+            Uhr.Stop()
+        End Try
+        Return Texte
+    End Function
+
 End Module
