@@ -120,31 +120,11 @@ Public Class GarantietabelleTests
         Fenster.Button4.PerformClick()
         Fenster.Button7.PerformClick()
         Dim Datei = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
-        SpeichernUnter(Datei, Sub() Fenster.Button1.PerformClick())
+        MitDateien(Sub() Fenster.Button1.PerformClick(), Datei)
         Dim Zeilen = File.ReadAllLines(Datei)
         Assert.Equal(7722, Zeilen.Length)
         Assert.Equal("1/0_2/0_3/0,1", Zeilen(0))
         Assert.Equal("8/1_9/1_10/1,7722", Zeilen(7721))
-    End Sub
-
-    ''' <summary>Runs Aktion and answers the save dialog it opens with the file Pfad.</summary>
-    Private Shared Sub SpeichernUnter(Pfad As String, Aktion As Action)
-        Dim Uhr As New Timer With {.Interval = 100}
-        Dim Takte = 0
-        AddHandler Uhr.Tick, Sub()
-                                 Dim Dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.GetType().Name = "DialogForm")
-                                 If Dialog Is Nothing Then Return
-                                 Takte += 1
-                                 If Takte < 3 Then Return
-                                 Dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Pfad
-                                 Dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
-                             End Sub
-        Uhr.Start()
-        Try
-            Aktion()
-        Finally
-            Uhr.Stop()
-        End Try
     End Sub
 
 End Class
