@@ -12,9 +12,7 @@ Public Class DreierBlockTests
         Array.Clear(TB, 0, TB.Length)
         Array.Clear(TB2_, 0, TB2_.Length)
         File.Delete(Datei)
-        Autoload = True
-        Autoloadsystem = ToJDatei(13, "1110002221021", "0001112220120", "1011110000002")
-        Meldungen(Sub() Oeffnen("System laden", "laden"))
+        SystemLaden(13, "1110002221021", "0001112220120", "1011110000002")
         Return Oeffnen("3er Block Summe", "D_3er_Block_Summe")
     End Function
 
@@ -22,10 +20,6 @@ Public Class DreierBlockTests
     Private Shared Sub Druecke(Knopf As Button)
         If TypeOf Knopf.Parent Is TabPage Then CType(Knopf.Parent.Parent, TabControl).SelectedTab = Knopf.Parent
         Knopf.PerformClick()
-    End Sub
-
-    Private Shared Sub Klick(Feld As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Feld, {EventArgs.Empty})
     End Sub
 
     ''' <summary>Ticks only the given boxes among CheckBox1 … CheckBox13, then presses Knopf.</summary>
@@ -49,12 +43,12 @@ Public Class DreierBlockTests
     Public Sub KlickMarkiertMusterUndNimmtEsZurueck()
         Dim F = Oeffne()
         For Each Feld In {F.TB1, F.TB171, F.TB2_109, F.TB2_171}
-            Klick(Feld)
+            Klicken(Feld)
             Assert.Equal(Color.Red, Feld.BackColor)
         Next
         Assert.True(TB(101) And TB(569) And TB2_(501) And TB2_(569))
-        Klick(F.TB1)
-        Klick(F.TB2_109)
+        Klicken(F.TB1)
+        Klicken(F.TB2_109)
         Assert.Equal(Color.LightGreen, F.TB1.BackColor)
         Assert.False(TB(101) Or TB2_(501))
     End Sub
@@ -73,12 +67,12 @@ Public Class DreierBlockTests
     <Fact>
     Public Sub MarkiertesMusterSondertAAus()
         Dim F = Oeffne()
-        Klick(F.TB1) ' "111" in row 1-3
+        Klicken(F.TB1) ' "111" in row 1-3
         Assert.Equal({B, C}, Rechne(F, F.Button6, F.CheckBox3))
-        Klick(F.TB1)
-        Klick(F.TB109) ' "11" in row 1-2: Tag 501
+        Klicken(F.TB1)
+        Klicken(F.TB109) ' "11" in row 1-2: Tag 501
         Assert.Equal({B, C}, Rechne(F, F.Button6, F.CheckBox4))
-        Klick(F.TB2_109) ' "11" in row 2-3 of the ungerade tab: Tag 501
+        Klicken(F.TB2_109) ' "11" in row 2-3 of the ungerade tab: Tag 501
         Assert.Equal({B, C}, Rechne(F, F.Button6, F.CheckBox8))
     End Sub
 
@@ -91,8 +85,8 @@ Public Class DreierBlockTests
                 Assert.Empty(Meldungen(Sub() Druecke(Knopf)))
                 Assert.True(File.Exists(Datei), Knopf.Name)
             Next
-            Klick(F.TB1)
-            Klick(F.TB2_109)
+            Klicken(F.TB1)
+            Klicken(F.TB2_109)
             F.NumericUpDown2.Value = 60
             Assert.Empty(Meldungen(Sub() Rechne(F, F.Button100, F.CheckBox3)))
             Array.Clear(TB, 0, TB.Length)

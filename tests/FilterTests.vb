@@ -4,16 +4,9 @@ Public Class FilterTests
 
     Private Const Lizenz As String = "Information: Diese Funktion ist in dieser Version, nur zu Testzwecken. Wenn Ihnen diese Funktion gefällt können Sie diese gerne dazubuchen."
 
-    ''' <summary>27 rows of 13: matches 1-10 all "1", matches 11-13 each combination 000 … 222.</summary>
-    Private Shared Function System27() As String()
-        Return (From a In "012" From b In "012" From c In "012" Select "1111111111" & a & b & c).ToArray()
-    End Function
-
     ''' <summary>Loads the rows through "System laden" and opens the screen with this caption.</summary>
     Private Shared Function Oeffne(Of T As Form)(Beschriftung As String) As T
-        Autoload = True
-        Autoloadsystem = ToJDatei(13, System27())
-        Oeffnen("System laden", "laden")
+        SystemLaden(13, System27())
         Return CType(Oeffnen(Beschriftung, GetType(T).Name), T)
     End Function
 

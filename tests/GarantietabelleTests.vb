@@ -2,28 +2,13 @@ Imports System.IO
 
 Public Class GarantietabelleTests
 
-    ''' <summary>Loads the 27-row system through laden: matches 1-10 "1", matches 11-13 every combination.</summary>
-    Private Shared Sub System27Laden()
-        Dim Reihen As New List(Of String)
-        For Each a11 In "102"
-            For Each a12 In "102"
-                For Each a13 In "102"
-                    Reihen.Add("1111111111" & a11 & a12 & a13)
-                Next
-            Next
-        Next
-        Autoload = True
-        Autoloadsystem = ToJDatei(13, Reihen.ToArray())
-        Oeffnen("System laden", "laden")
-    End Sub
-
     Private Shared Function Feld(Fenster As Form, Name As String) As String
         Return Fenster.Controls(Name).Text
     End Function
 
     <Fact>
     Public Sub Garantietabelle_AnalysiertDasSystem_BeimOeffnenUndAktualisieren()
-        System27Laden()
+        SystemLaden(13, System27())
         Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
         Assert.Equal({"27", "10", "0", "3"}, {"TextBox17", "TextBox16", "TextBox63", "TextBox64"}.Select(Function(n) Feld(Fenster, n)))
         Assert.Equal({"27", "0", "0", "9", "9", "9"}, {"TextBox18", "TextBox19", "TextBox20", "TextBox54", "TextBox55", "TextBox56"}.Select(Function(n) Feld(Fenster, n)))
@@ -37,7 +22,7 @@ Public Class GarantietabelleTests
 
     <Fact>
     Public Sub Garantietabelle_PrueftJedesGetippteErgebnis_MitDemGeladenenSystem()
-        System27Laden()
+        SystemLaden(13, System27())
         Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
         Fenster.RadioButton8.Checked = True
         Assert.Empty(Meldungen(Sub() Fenster.Button46.PerformClick()))
@@ -51,7 +36,7 @@ Public Class GarantietabelleTests
 
     <Fact>
     Public Sub Garantietabelle_GrenzenDerAnzahlen_LassenNurPassendeErgebnisseZu()
-        System27Laden()
+        SystemLaden(13, System27())
         Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
         Fenster.RadioButton3.Checked = True
         Assert.Empty(Meldungen(Sub() Fenster.Button46.PerformClick()))
@@ -61,7 +46,7 @@ Public Class GarantietabelleTests
 
     <Fact>
     Public Sub Garantietabelle_HtmlReport_SchreibtDieTabelleNebenDasProgramm()
-        System27Laden()
+        SystemLaden(13, System27())
         Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
         Fenster.RadioButton8.Checked = True
         Fenster.Button46.PerformClick()
@@ -76,7 +61,7 @@ Public Class GarantietabelleTests
 
     <Fact>
     Public Sub Kombinationen_DatenBerechnen_ZaehltBeimZweitenKlickNichtDoppelt()
-        System27Laden()
+        SystemLaden(13, System27())
         Dim Fenster = CType(Oeffnen("Kombinationen", "Kombinationen"), Kombinationen)
         Fenster.Button4.PerformClick()
         Fenster.Button4.PerformClick()
@@ -99,7 +84,7 @@ Public Class GarantietabelleTests
 
     <Fact>
     Public Sub Kombinationen_DreierHaeufigkeit_ZeigtDieHaeufigstenBeimBlaettern()
-        System27Laden()
+        SystemLaden(13, System27())
         Dim Fenster = CType(Oeffnen("Kombinationen", "Kombinationen"), Kombinationen)
         Fenster.Button4.PerformClick()
         Fenster.Button7.PerformClick()
@@ -115,7 +100,7 @@ Public Class GarantietabelleTests
 
     <Fact>
     Public Sub Kombinationen_DrS_SchreibtDieDreierMitRangInDieGewaehlteDatei()
-        System27Laden()
+        SystemLaden(13, System27())
         Dim Fenster = CType(Oeffnen("Kombinationen", "Kombinationen"), Kombinationen)
         Fenster.Button4.PerformClick()
         Fenster.Button7.PerformClick()

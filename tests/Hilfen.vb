@@ -17,6 +17,24 @@ Public Module Hilfen
         Return Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Name = FormName)
     End Function
 
+    ''' <summary>Loads these rows through the start's "System laden", as a .ToJ argument does; returns the
+    ''' messages it showed.</summary>
+    Public Function SystemLaden(SystemZahl As Byte, ParamArray Reihen() As String) As List(Of String)
+        Autoload = True
+        Autoloadsystem = ToJDatei(SystemZahl, Reihen)
+        Return Meldungen(Sub() Oeffnen("System laden", "laden"))
+    End Function
+
+    ''' <summary>27 rows of 13: matches 1-10 all "1", matches 11-13 each combination 000 … 222.</summary>
+    Public Function System27() As String()
+        Return (From a In "012" From b In "012" From c In "012" Select "1111111111" & a & b & c).ToArray()
+    End Function
+
+    ''' <summary>Raises Click as a mouse click does, for controls without PerformClick.</summary>
+    Public Sub Klicken(Feld As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Feld, {EventArgs.Empty})
+    End Sub
+
     Public Sub AlleSchliessen()
         For Each Fenster In Application.OpenForms.Cast(Of Form)().ToList()
             Fenster.Close()

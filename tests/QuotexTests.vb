@@ -14,19 +14,13 @@ Public Class QuotexTests
         OrtEigeneDateien = AlterOrt
     End Sub
 
-    Private Sub SystemLaden()
-        Autoload = True
-        Autoloadsystem = ToJDatei(13, "1021021021021", "1110002221100")
-        Assert.Empty(Meldungen(Sub() Oeffnen("System laden", "laden")))
-    End Sub
-
     Private Shared Function Feld(Of T As Control)(Fenster As Form, Name As String) As T
         Return DirectCast(Fenster.Controls.Find(Name, True).Single(), T)
     End Function
 
     <Fact>
     Public Sub Quotex5500_21_ListetDieReihen()
-        SystemLaden()
+        Assert.Empty(SystemLaden(13, "1021021021021", "1110002221100"))
         Dim Fenster = Oeffnen("Quotex 5500/21", "Quotex_5500_21")
         Feld(Of Button)(Fenster, "aktualisiere").PerformClick()
         Assert.Equal({"Nr.: 1 - 1 0 2 1 0 2 1 0 2 1 0 2 1 ", "Nr.: 2 - 1 1 1 0 0 0 2 2 2 1 1 0 0 "}, Feld(Of ListBox)(Fenster, "ListBox1").Items.Cast(Of String)().ToArray())
@@ -77,10 +71,10 @@ Public Class QuotexTests
 
     <Fact>
     Public Sub Quotex13_ListetDieReihen_Label7TutNichts()
-        SystemLaden()
+        Assert.Empty(SystemLaden(13, "1021021021021", "1110002221100"))
         Dim Fenster = Oeffnen("Quotex 13", "Quotex13")
         Feld(Of Button)(Fenster, "aktualisiere").PerformClick()
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Feld(Of Label)(Fenster, "Label7"), {EventArgs.Empty})
+        Klicken(Feld(Of Label)(Fenster, "Label7"))
         Assert.Equal({"Nr.: 1 - 1 0 2 1 0 2 1 0 2 1 0 2 1 ", "Nr.: 2 - 1 1 1 0 0 0 2 2 2 1 1 0 0 "}, Feld(Of ListBox)(Fenster, "ListBox1").Items.Cast(Of String)().ToArray())
         Assert.Equal("Anzahl Reihen : 2", Feld(Of TextBox)(Fenster, "TBAnzahlReihen").Text)
     End Sub

@@ -11,15 +11,9 @@ Public Class ZweierBlockTests
     Private Function Laden(Beschriftung As String, FormName As String) As Form
         Array.Clear(TB, 0, TB.Length)
         Array.Clear(TB2_, 0, TB2_.Length)
-        Autoload = True
-        Autoloadsystem = ToJDatei(13, "1021021021021", "1111111111111", "1111111102002")
-        Oeffnen("System laden", "laden")
+        SystemLaden(13, "1021021021021", "1111111111111", "1111111102002")
         Return Oeffnen(Beschriftung, FormName)
     End Function
-
-    Private Sub Klicken(Marke As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Marke, {EventArgs.Empty})
-    End Sub
 
     Private Function Feld(F As Form, Name As String) As Control
         Return F.Controls.Find(Name, True).Single()
