@@ -75,17 +75,16 @@ Partial Public Class D_3er_Block_Summe
                 For i = 1 To 171
                     Feld = FindControl("TB" + i.ToString, Me)
                     TB(Feld.Tag) = sr.ReadLine
-                    If TB(Feld.Tag) = True Then Feld.BackColor = Color.Red
                 Next
                 For i = 109 To 171
                     Feld = FindControl("TB2_" + i.ToString, Me)
                     TB2_(Feld.Tag) = sr.ReadLine
-                    If TB2_(Feld.Tag) = True Then Feld.BackColor = Color.Red
                 Next
             Catch ex As Exception
             End Try
             sr.Close()
         End If
+        Markierungen_zeigen(Me, 1)
     End Sub
 
     ''' <summary>

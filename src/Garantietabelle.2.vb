@@ -373,6 +373,7 @@ Partial Public Class Garantietabelle
         ' shown.
         Anzahl0min = 16 : Anzahl1min = 16 : Anzahl2min = 16 ' Min vor der Schleife auf 16
         Anzahl0max = 0 : Anzahl1max = 0 : Anzahl2max = 0    ' Max vor der Schleife auf 0
+        ATipp1max = 0 : ATipp0max = 0 : ATipp2max = 0
 
         For RT = 1 To AnzahlReihen
             Anzahl1 = 0 : Anzahl0 = 0 : Anzahl2 = 0

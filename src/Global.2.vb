@@ -250,4 +250,20 @@ Partial Public Class [Global]
         Vs(243) = "22222"
     End Sub
 
+    ''' <summary>
+    ''' Paints red each pattern box of a block form whose shared flag is set (TB from number Erstes,
+    ''' TB2_ from 109, both up to 171): the flags stay in force after the form is closed.
+    ''' </summary>
+    Public Shared Sub Markierungen_zeigen(Fenster As Form, Erstes As Integer)
+        Dim Feld As Control
+        For i = Erstes To 171
+            Feld = FindControl("TB" + i.ToString, Fenster)
+            If TB(Feld.Tag) = True Then Feld.BackColor = Color.Red
+        Next
+        For i = 109 To 171
+            Feld = FindControl("TB2_" + i.ToString, Fenster)
+            If TB2_(Feld.Tag) = True Then Feld.BackColor = Color.Red
+        Next
+    End Sub
+
 End Class

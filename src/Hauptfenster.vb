@@ -44,6 +44,7 @@ Public Class Hauptfenster
             Autoload = True
             Autoloadsystem = My.Application.CommandLineArgs(0)
             laden.Show()
+            Autoload = False
         End If
     End Sub
 

@@ -52,6 +52,7 @@ Public Class MehrereDateien
         ListBox3.Items.Clear()
         Cursor.Current = Cursors.WaitCursor
         If AnzahlSysteme = 0 Then Exit Sub
+        SystemZahl = Systemzahlv.Skip(1).Take(AnzahlSysteme).Max()
         Try
             For n As Integer = 1 To AnzahlSysteme
                 Dim fs = New FileStream(filenamen(n - 1), FileMode.Open, FileAccess.Read)

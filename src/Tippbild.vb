@@ -198,7 +198,7 @@ Public Class Tippbild
         Dim anz As Integer
         ' The ReDim drops the previous filtered rows. All 15 columns are copied whatever
         ' SystemZahl is.
-        ReDim Tippreihen2(AnzahlReihen, 15)
+        ReDim Tippreihen2(1600000, 15)
         ListBox2.Items.Clear()
         For i = 1 To AnzahlReihen
             k = 0

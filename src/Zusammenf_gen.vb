@@ -105,6 +105,7 @@ Public Class Zusammenfügen
         ' Files 1 and 2 are required. Files 3 to 5 are skipped when their dialog has no file name.
         If OpenFileDialog1.FileName = "" Then Exit Sub
         If OpenFileDialog2.FileName = "" Then Exit Sub
+        SystemZahl = {Systemzahlv1, Systemzahlv2, Systemzahlv3, Systemzahlv4, Systemzahlv5}.Max()
 
         '##############################erste Datei laden##############
         Try

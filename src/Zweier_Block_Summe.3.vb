@@ -12,6 +12,10 @@ Partial Public Class Zweier_Block_Summe
         Berechnen(Me, Block1, Block2)
     End Sub
 
+    Private Sub Zweier_Block_Summe_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Markierungen_zeigen(Me, 109)
+    End Sub
+
     ''' <summary>
     ''' The filter of both 2er block forms (the Kylau form pairs other matches): a row is kept when
     ''' each block's sum lies in its range and differs from the ticked "Summe aussondern" values, and

@@ -12,4 +12,8 @@ Partial Public Class Zweier_Block_Summe_Kylau
         Zweier_Block_Summe.Berechnen(Me, Block1, Block2)
     End Sub
 
+    Private Sub Zweier_Block_Summe_Kylau_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Markierungen_zeigen(Me, 109)
+    End Sub
+
 End Class

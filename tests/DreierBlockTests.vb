@@ -77,6 +77,13 @@ Public Class DreierBlockTests
     End Sub
 
     <Fact>
+    Public Sub MarkeIstBeimWiederoeffnenRot()
+        Klicken(Oeffne().TB1)
+        Dim F As D_3er_Block_Summe = Oeffnen("3er Block Summe", "D_3er_Block_Summe")
+        Assert.Equal(Color.Red, F.TB1.BackColor)
+    End Sub
+
+    <Fact>
     Public Sub EinstellungenWerdenGespeichertUndBeimOeffnenGelesen()
         Dim F = Oeffne()
         Try

@@ -21,6 +21,11 @@ Public Class FilterTests
         Assert.Equal(20, AnzahlReihen2)
         Assert.Equal(20, F.ListBox2.Items.Count)
         Assert.Equal("Anzahl Reihen : 20", F.TBAnzahlReihen2.Text)
+        ' A later job may write more result rows than the system has.
+        Dim G = CType(Oeffnen("12er Grundtipp", "K_Spezial6_12erGrundtipp"), K_Spezial6_12erGrundtipp)
+        G.TextBox216.Text = "1111111111000"
+        Assert.Equal({Lizenz}, Meldungen(Sub() G.Button1.PerformClick()))
+        Assert.Equal(702, G.ListBox2.Items.Count)
     End Sub
 
     <Fact>

@@ -21,6 +21,16 @@ Public Class GarantietabelleTests
     End Sub
 
     <Fact>
+    Public Sub Garantietabelle_AktualisierenZaehltDieLaengstenFolgenDesNeuenSystems()
+        SystemLaden(13, System27())
+        Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
+        Autoloadsystem = ToJDatei(13, "1111111111110", "0002211111111")
+        Application.OpenForms.OfType(Of Hauptfenster)().First().FlowLayoutPanel1.Controls.OfType(Of Button)().First(Function(b) b.Text = "System laden").PerformClick()
+        Fenster.aktualisieren.PerformClick()
+        Assert.Equal({"12", "3", "2"}, {"TextBox73", "TextBox72", "TextBox71"}.Select(Function(n) Feld(Fenster, n)))
+    End Sub
+
+    <Fact>
     Public Sub Garantietabelle_PrueftJedesGetippteErgebnis_MitDemGeladenenSystem()
         SystemLaden(13, System27())
         Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)

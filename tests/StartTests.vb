@@ -17,4 +17,22 @@ Public Class StartTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub DieArgumentDateiWirdNurEinmalGeladen()
+        Dim Argumente = GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Argumente.SetValue(Global.Mivovel.My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)({ToJDatei(13, "1111111111111")}))
+        Try
+            AlleSchliessen()
+            Dim Start As New Hauptfenster()
+            Assert.Empty(Meldungen(Sub() Start.Show()))
+            Assert.Equal(1, AnzahlReihen)
+            Application.OpenForms("laden").Close()
+            Dim Knopf = Start.FlowLayoutPanel1.Controls.OfType(Of Button)().Single(Function(b) b.Text = "System laden")
+            Assert.Empty(MitDateien(Sub() Knopf.PerformClick(), ToJDatei(13, "2222222222222", "0000000000000")))
+            Assert.Equal(2, AnzahlReihen)
+        Finally
+            Argumente.SetValue(Global.Mivovel.My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)({}))
+        End Try
+    End Sub
+
 End Class

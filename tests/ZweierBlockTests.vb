@@ -55,6 +55,14 @@ Public Class ZweierBlockTests
     End Sub
 
     <Fact>
+    Public Sub MarkeIstBeimWiederoeffnenInBeidenFensternRot()
+        Klicken(Feld(Laden("2er Block Summe Kylau", "Zweier_Block_Summe_Kylau"), "TB2_169"))
+        For Each Fenster In {"2er Block Summe Kylau|Zweier_Block_Summe_Kylau", "2er Block Summe|Zweier_Block_Summe"}
+            Assert.Equal(Drawing.Color.Red, Feld(Oeffnen(Fenster.Split("|"c)(0), Fenster.Split("|"c)(1)), "TB2_169").BackColor)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub BerechnenBehaeltDieReihenInDenSummen()
         Dim F As Zweier_Block_Summe = Laden("2er Block Summe", "Zweier_Block_Summe")
         Assert.Equal({Reihe1, Reihe3}, Berechnen(F))
