@@ -156,7 +156,7 @@ Public Class FilterTests
         Dim F = Oeffne(Of Grundtipp_nach_Positionen)("Grundtipp nach Positionen")
         ' The comparison set: the same 27 endings moved to matches 1-3, loaded through the start form.
         Autoloadsystem = ToJDatei(13, System27().Select(Function(r) r.Substring(10) & r.Substring(0, 10)).ToArray())
-        Application.OpenForms.OfType(Of Hauptfenster)().First().FlowLayoutPanel1.Controls.OfType(Of Button)().First(Function(b) b.Text = "System laden").PerformClick()
+        Eintrag(Application.OpenForms.OfType(Of Hauptfenster)().First(), "System laden").PerformClick()
         F.Button7.PerformClick()
         F.NumericUpDown1.Value = 2 : F.NumericUpDown2.Value = 5
         Assert.Equal({Lizenz}, Meldungen(Sub() F.Button1.PerformClick()))

@@ -25,7 +25,7 @@ Public Class GarantietabelleTests
         SystemLaden(13, System27())
         Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
         Autoloadsystem = ToJDatei(13, "1111111111110", "0002211111111")
-        Application.OpenForms.OfType(Of Hauptfenster)().First().FlowLayoutPanel1.Controls.OfType(Of Button)().First(Function(b) b.Text = "System laden").PerformClick()
+        Eintrag(Application.OpenForms.OfType(Of Hauptfenster)().First(), "System laden").PerformClick()
         Fenster.aktualisieren.PerformClick()
         Assert.Equal({"12", "3", "2"}, {"TextBox73", "TextBox72", "TextBox71"}.Select(Function(n) Feld(Fenster, n)))
     End Sub

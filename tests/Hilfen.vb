@@ -11,10 +11,14 @@ Public Module Hilfen
         AlleSchliessen()
         Dim Start As New Hauptfenster()
         Start.Show()
-        Dim Knopf = Start.FlowLayoutPanel1.Controls.OfType(Of Button)().Single(Function(b) b.Text = Beschriftung)
-        Knopf.PerformClick()
+        Eintrag(Start, Beschriftung).PerformClick()
         If FormName Is Nothing Then Return Nothing
         Return Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Name = FormName)
+    End Function
+
+    ''' <summary>The start form's entry with this caption.</summary>
+    Public Function Eintrag(Start As Hauptfenster, Beschriftung As String) As Button
+        Return Start.FlowLayoutPanel1.Controls.OfType(Of Button)().Single(Function(b) b.Text = Beschriftung)
     End Function
 
     ''' <summary>Loads these rows through the start's "System laden", as a .ToJ argument does; returns the

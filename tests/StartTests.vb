@@ -27,8 +27,7 @@ Public Class StartTests
             Assert.Empty(Meldungen(Sub() Start.Show()))
             Assert.Equal(1, AnzahlReihen)
             Application.OpenForms("laden").Close()
-            Dim Knopf = Start.FlowLayoutPanel1.Controls.OfType(Of Button)().Single(Function(b) b.Text = "System laden")
-            Assert.Empty(MitDateien(Sub() Knopf.PerformClick(), ToJDatei(13, "2222222222222", "0000000000000")))
+            Assert.Empty(MitDateien(Sub() Eintrag(Start, "System laden").PerformClick(), ToJDatei(13, "2222222222222", "0000000000000")))
             Assert.Equal(2, AnzahlReihen)
         Finally
             Argumente.SetValue(Global.Mivovel.My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)({}))
