@@ -101,6 +101,11 @@ Public Class Favoritenzahlen
         Dim gef As Boolean
         Dim wert As Integer
         xx = 0
+        For i4 = 1 To 13
+            imz(i4, 1) = 0
+            imz(i4, 0) = 0
+            imz(i4, 2) = 0
+        Next i4
         For n = 1 To AnzahlReihen
             For i4 = 1 To 13
                 If Tippreihen(n, i4) = 1 Then imz(i4, 1) += 1
@@ -170,8 +175,8 @@ Public Class Favoritenzahlen
                 Tippreihen2(xx, 14) = Tippreihen(n, 14)
                 Tippreihen2(xx, 15) = Tippreihen(n, 15)
             End If
-            ListBox2.Items.Add("Spielnummer : " & mi.ToString & "----" & lx.ToString)
         Next n
+        ListBox2.Items.Add("Spielnummer : " & mi.ToString & "----" & lx.ToString)
         ' This handler writes only Tippreihen2 and AnzahlReihen2; Tippreihen and AnzahlReihen keep
         ' the unshortened set.
         AnzahlReihen2 = xx
