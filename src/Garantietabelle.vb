@@ -450,6 +450,10 @@ Partial Public Class Garantietabelle
                                 z5 += 1
                             End If
 
+                            If z3 > ATipp0max OrElse z4 > ATipp1max OrElse z5 > ATipp2max Then
+                                c7 = 1
+                            End If
+
                             If a20(i - 1) = 0 And a20(i) <> 0 Then
                                 z3 = 0
                             End If
@@ -630,18 +634,17 @@ Partial Public Class Garantietabelle
 
             Try
 
-                ' The bounds 499 and 3999 limit which cells are read from matrixmatch.
+                ' The bounds 500 and 4000 cover every cell of matrixmatch.
                 For zepp = 0 To 1
 
                     For zeppx = 0 To 30
 
-                        For zeppy = 0 To 499
+                        For zeppy = 0 To 500
 
-                            For zeppz = 0 To 3999
+                            For zeppz = 0 To 4000
 
-                                ' Only combinations that occurred are listed. Nothing is listed or
-                                ' summed for 11 matches.
-                                If (matrixmatch(zepp, zeppx, zeppy, zeppz) > 0) And (SystemZahl > 11) Then
+                                ' Only combinations that occurred are listed.
+                                If (matrixmatch(zepp, zeppx, zeppy, zeppz) > 0) And (SystemZahl > 10) Then
 
                                     laufk2 = laufk2 + 1
                                     pp = pp + 1
