@@ -189,6 +189,7 @@ Partial Public Class [Global]
         ' FileMode.Create overwrites any existing report of the same name.
         Dim FS As New System.IO.FileStream(Filename, System.IO.FileMode.Create, System.IO.FileAccess.ReadWrite)
         Dim SR As New System.IO.StreamWriter(FS)
+        Try
 
         sLine = "<HTML>"
         SR.WriteLine(sLine)
@@ -253,10 +254,12 @@ Partial Public Class [Global]
         sLine = "</HTML>"
         SR.Write(sLine)
 
+        Finally
         ' The writer is closed first so its buffered text is flushed before the file stream
         ' closes.
         SR.Close()
         FS.Close()
+        End Try
 
     End Sub
 
