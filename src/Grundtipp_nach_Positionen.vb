@@ -19,16 +19,15 @@ Public Class Grundtipp_nach_Positionen
 
         ' lesen der Tippreihen
         For Nr As Integer = 1 To AnzahlReihen
-            ' Exit For ends the copying as well as the listing, so only the first Boxgrenze rows
-            ' reach Tippreihen1, while AnzahlReihen1 still takes the full count.
-            If Boxgrenze < Nr Then Exit For
+            ' Every row reaches Tippreihen1, matching AnzahlReihen1; only the first Boxgrenze
+            ' rows are listed.
             Dim x As String = ""
             For i As Integer = 1 To SystemZahl
                 x = x & Tippreihen(Nr, i).ToString & " "
                 Tippreihen1(Nr, i) = Tippreihen(Nr, i)
             Next
             ' ausgabe der Tippreihen
-            ListBox1.Items.Add("Nr.: " & Nr.ToString & " - " & x)
+            If Nr <= Boxgrenze Then ListBox1.Items.Add("Nr.: " & Nr.ToString & " - " & x)
         Next
         ' anzeige der Anzahl der erstellten Reihen.
         TBAnzahlReihen.Text = "Anzahl Reihen : " & AnzahlReihen.ToString
@@ -45,14 +44,13 @@ Public Class Grundtipp_nach_Positionen
 
         ' lesen der Tippreihen
         For Nr As Integer = 1 To AnzahlReihen
-            If Boxgrenze < Nr Then Exit For
             Dim x As String = ""
             For i As Integer = 1 To SystemZahl
                 x = x & Tippreihen(Nr, i).ToString & " "
                 Tippreihen1(Nr, i) = Tippreihen(Nr, i)
             Next
             ' ausgabe der Tippreihen
-            ListBox1.Items.Add("Nr.: " & Nr.ToString & " - " & x)
+            If Nr <= Boxgrenze Then ListBox1.Items.Add("Nr.: " & Nr.ToString & " - " & x)
         Next
         ' anzeige der Anzahl der erstellten Reihen.
         TBAnzahlReihen.Text = "Anzahl Reihen : " & AnzahlReihen.ToString
@@ -83,19 +81,18 @@ Public Class Grundtipp_nach_Positionen
         Cursor.Current = Cursors.WaitCursor   ' Cursor auf Sanduhr setzen
 
         ' lesen der Tippreihen
-        For Nr As Integer = 1 To AnzahlReihen
-            If Boxgrenze < Nr Then Exit For
+        AnzahlReihen3 = Math.Min(AnzahlReihen, Tippreihen3.GetUpperBound(0))
+        For Nr As Integer = 1 To AnzahlReihen3
             Dim x As String = ""
             For i As Integer = 1 To SystemZahl
                 x = x & Tippreihen(Nr, i).ToString & " "
                 Tippreihen3(Nr, i) = Tippreihen(Nr, i)
             Next
             ' ausgabe der Tippreihen
-            ListBox3.Items.Add("Nr.: " & Nr.ToString & " - " & x)
+            If Nr <= Boxgrenze Then ListBox3.Items.Add("Nr.: " & Nr.ToString & " - " & x)
         Next
         ' anzeige der Anzahl der erstellten Reihen.
-        TBAnzahlReihen3.Text = "Anzahl Reihen : " & AnzahlReihen.ToString
-        AnzahlReihen3 = AnzahlReihen
+        TBAnzahlReihen3.Text = "Anzahl Reihen : " & AnzahlReihen3.ToString
 
         Cursor.Current = Cursors.Default ' Cursor wieder normal setzen
 
@@ -122,11 +119,11 @@ Public Class Grundtipp_nach_Positionen
             x1 = sr0.ReadToEnd
             sr0.Close()
             ' Lines are split on LF only. An empty piece, for example after a trailing newline,
-            ' makes the indexing or CByte fail. The Catch keeps the lines already read, and the
-            ' filter still runs.
+            ' is skipped. Any other failure shows a warning and the filter does not run.
             Dim split_text() = x1.Split(vbLf)       'teilt nach dem delimiter 
             Dim linie As String() = New String(4) {}
             For y = 0 To split_text.Length - 1            'durchlauf der Excel-Zeilen.
+                If split_text(y).Trim() = "" Then Continue For
                 linie = Split(split_text(y), " ")
                 For x0 = 0 To 4                             'durchlauf der Excel-Spalten.
                     BED(y + 1, x0 + 1) = CByte(linie(x0))
@@ -134,6 +131,8 @@ Public Class Grundtipp_nach_Positionen
             Next
         Catch ex As Exception
             MessageBox.Show("Leider kam es zu einem Fehler beim Einlesen der 5er Reihen.  ", "Fehler beim importieren", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Cursor.Current = Cursors.Default ' Cursor wieder normal setzen
+            Exit Sub
         End Try
 
         ListBox2.Items.Clear()
@@ -237,6 +236,7 @@ Public Class Grundtipp_nach_Positionen
             Dim split_text() = x1.Split(vbLf)       'teilt nach dem delimiter 
             Dim linie As String() = New String(4) {}
             For y = 0 To split_text.Length - 1            'durchlauf der Excel-Zeilen.
+                If split_text(y).Trim() = "" Then Continue For
                 linie = Split(split_text(y), " ")
                 For x0 = 0 To 4                             'durchlauf der Excel-Spalten.
                     BED(y + 1, x0 + 1) = CByte(linie(x0))
@@ -244,6 +244,8 @@ Public Class Grundtipp_nach_Positionen
             Next
         Catch ex As Exception
             MessageBox.Show("Leider kam es zu einem Fehler beim Einlesen der 5er Reihen.  ", "Fehler beim importieren", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Cursor.Current = Cursors.Default ' Cursor wieder normal setzen
+            Exit Sub
         End Try
 
         ListBox2.Items.Clear()
