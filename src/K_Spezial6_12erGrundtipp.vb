@@ -157,8 +157,7 @@ Public Class K_Spezial6_12erGrundtipp
 
         anzahl = 0
         Try
-            ' A short or non-numeric winning row stops parsing at that position without a message.
-            ' The later Z entries stay 0 and so count as hits against outcome 0.
+            ' A short or non-numeric winning row stops parsing with a message and ends the check.
             Z(1) = CInt(TextBox216.Text.Substring(0, 1))
             Z(2) = CInt(TextBox216.Text.Substring(1, 1))
             Z(3) = CInt(TextBox216.Text.Substring(2, 1))
@@ -175,6 +174,9 @@ Public Class K_Spezial6_12erGrundtipp
             Z(12) = CInt(TextBox216.Text.Substring(11, 1))
             Z(13) = CInt(TextBox216.Text.Substring(12, 1))
         Catch Ex As Exception
+            Cursor.Current = Cursors.Default
+            MessageBox.Show("Die Gewinnreihe muss aus 13 Ziffern bestehen.", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
         anzahl = 0
