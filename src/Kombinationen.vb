@@ -254,7 +254,7 @@ Public Class Kombinationen
                     For sp3 = sp1 + 1 To 13
                         For sp4 = 0 To 2
                             sz = sz + 1
-                            If sz > min And sz <= max Then
+                            If sz >= min And sz <= max Then
                                 Chart2.Series(0).Points(sz - min).ToolTip = "Nummer: " + z2z(sz) + " Wert:" + CStr(qsta2z(sz)) + "  -" + CStr(sz)
                             End If
                         Next
@@ -288,7 +288,7 @@ Public Class Kombinationen
                             For sp5 = sp3 + 1 To 13
                                 For sp6 = 0 To 2
                                     sz = sz + 1
-                                    If sz > min And sz <= max Then
+                                    If sz >= min And sz <= max Then
                                         Chart2.Series(0).Points(sz - min).ToolTip = "Nummer: " + z2z(sz) + " Wert:" + CStr(qsta2z(sz)) + "  -" + CStr(sz)
                                     End If
                                 Next
@@ -908,6 +908,7 @@ Public Class Kombinationen
 
             Dim file As New System.IO.StreamWriter(fs)
 
+            Try
             sz = 0
             For sp1 = 1 To 11
                 For sp2 = 0 To 2
@@ -928,10 +929,12 @@ Public Class Kombinationen
                 Next
             Next
 
+            Finally
             ' Closing the writer flushes the buffered lines. Without it, the file can be left
             ' incomplete.
             file.Close()
             fs.Close()
+            End Try
      
         End If
 
