@@ -23,11 +23,10 @@ Public Class MehrereDateien
                 Cursor.Current = Cursors.WaitCursor
                 If OpenFileDialog1.FileName = "" Then Exit Sub
                 filenamen = OpenFileDialog1.FileNames
-                AnzahlSysteme = filenamen.Length
                 Dim Anzahl As Integer = filenamen.Length
                 For i = 1 To Anzahl
-                    Dim fs = New FileStream(filenamen(i - 1), FileMode.Open, FileAccess.Read)
-                    Dim r = New BinaryReader(fs)
+                    Using fs As New FileStream(filenamen(i - 1), FileMode.Open, FileAccess.Read)
+                    Using r As New BinaryReader(fs)
                     TextBox1.AppendText(filenamen(i - 1) + Chr(13) + Chr(10))
 
                     ' A system file starts with a 32-bit row count followed by one byte. Only this
@@ -36,8 +35,11 @@ Public Class MehrereDateien
                     Systemzahlv(i) = r.ReadByte
                     r.Close()
                     fs.Close()
+                    End Using
+                    End Using
                     ' This is a running total: for example, files with 27 and 81 rows give 108.
                     AnzahlReihenv(0) += AnzahlReihenv(i)
+                    AnzahlSysteme = i
                     Label2.Text = "Anzahl Reihen : " & AnzahlReihenv(0).ToString
                 Next
             End If
@@ -55,8 +57,8 @@ Public Class MehrereDateien
         SystemZahl = Systemzahlv.Skip(1).Take(AnzahlSysteme).Max()
         Try
             For n As Integer = 1 To AnzahlSysteme
-                Dim fs = New FileStream(filenamen(n - 1), FileMode.Open, FileAccess.Read)
-                Dim r = New BinaryReader(fs)
+                Using fs As New FileStream(filenamen(n - 1), FileMode.Open, FileAccess.Read)
+                Using r As New BinaryReader(fs)
                 ' Skip the five header bytes so the reader sits on the first row. This must match
                 ' the header layout read in Button1_Click.
                 r.ReadInt32()
@@ -93,9 +95,13 @@ Public Class MehrereDateien
                 Next
                 r.Close()
                 fs.Close()
+                End Using
+                End Using
             Next
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fehler beim laden der ersten Datei", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Cursor.Current = Cursors.Default
+            Exit Sub
         End Try
 
         Try
