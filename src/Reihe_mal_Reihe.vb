@@ -24,14 +24,16 @@ Public Class Reihe_mal_Reihe
                 If OpenFileDialog1.FileName = "" Then
                     Exit Sub
                 End If
-                Dim sr As New System.IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
-                Dim br As New System.IO.BinaryReader(sr)
+                Using sr As New System.IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
+                Using br As New System.IO.BinaryReader(sr)
                 ' The file starts with an Int32 row count and then one byte for the tips per row.
                 ' Only this header is read here; the rows are read again when merging.
                 AnzahlReihenv1 = br.ReadInt32()
                 Systemzahlv1 = br.ReadByte()
                 br.Close()
                 sr.Close()
+                End Using
+                End Using
                 TBAnzahlReihen1.Text = "Anzahl Reihen : " + AnzahlReihenv1.ToString
             End If
         Catch ex As Exception
@@ -53,12 +55,14 @@ Public Class Reihe_mal_Reihe
                 If OpenFileDialog2.FileName = "" Then
                     Exit Sub
                 End If
-                Dim sr As New System.IO.FileStream(OpenFileDialog2.FileName, IO.FileMode.Open, IO.FileAccess.Read)
-                Dim br As New System.IO.BinaryReader(sr)
+                Using sr As New System.IO.FileStream(OpenFileDialog2.FileName, IO.FileMode.Open, IO.FileAccess.Read)
+                Using br As New System.IO.BinaryReader(sr)
                 AnzahlReihenv2 = br.ReadInt32()
                 Systemzahlv2 = br.ReadByte()
                 br.Close()
                 sr.Close()
+                End Using
+                End Using
                 TBAnzahlReihen2.Text = "Anzahl Reihen : " + AnzahlReihenv2.ToString
             End If
         Catch ex As Exception
@@ -98,8 +102,8 @@ Public Class Reihe_mal_Reihe
         Dim Anzahl2 As Integer
 
         Try
-            Dim sr As New System.IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
-            Dim br As New System.IO.BinaryReader(sr)
+            Using sr As New System.IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
+            Using br As New System.IO.BinaryReader(sr)
 
             Dim Anzahl As Integer
             Dim Systemzahl As Integer
@@ -139,6 +143,8 @@ Public Class Reihe_mal_Reihe
             Next r
             br.Close()
             sr.Close()
+            End Using
+            End Using
 
             For r = 1 To AnzahlReihenv1
                 ' Rows past Boxgrenze are still parsed and kept but not listed, so a very large
@@ -155,12 +161,13 @@ Public Class Reihe_mal_Reihe
             Next r
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fehler beim laden der ersten Datei", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
 
         Try
-            Dim sr As New System.IO.FileStream(OpenFileDialog2.FileName, IO.FileMode.Open, IO.FileAccess.Read)
-            Dim br As New System.IO.BinaryReader(sr)
+            Using sr As New System.IO.FileStream(OpenFileDialog2.FileName, IO.FileMode.Open, IO.FileAccess.Read)
+            Using br As New System.IO.BinaryReader(sr)
             Dim Anzahl As Integer
             Dim Systemzahl As Integer
             Dim sz1, sz2, sz3 As Integer
@@ -194,6 +201,8 @@ Public Class Reihe_mal_Reihe
             Next r
             br.Close()
             sr.Close()
+            End Using
+            End Using
             For r = 1 To AnzahlReihenv2
                 If r > Boxgrenze Then
                     Continue For
@@ -207,6 +216,7 @@ Public Class Reihe_mal_Reihe
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fehler beim laden der zweiten Datei", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
         Try
