@@ -20,7 +20,11 @@ Public Class Schneidefrei
         Dim Tippreihe1(13), Tippreihen1(13) As Integer
 
         ' Each of the first 13 characters must be a single digit. Text shorter than 13 characters
-        ' makes Substring throw, and a non-digit makes CInt throw; nothing here catches either.
+        ' or with a non-digit among them is reported and the calculation does not run.
+        If Not System.Text.RegularExpressions.Regex.IsMatch(Me.TextBox1.Text, "^[0-9]{13}") Then
+            MessageBox.Show("Die Gewinnreihe muss aus 13 Ziffern bestehen.", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         Tippreihe1(1) = CInt(Me.TextBox1.Text.Substring(0, 1))
         Tippreihe1(2) = CInt(Me.TextBox1.Text.Substring(1, 1))
         Tippreihe1(3) = CInt(Me.TextBox1.Text.Substring(2, 1))
@@ -445,6 +449,10 @@ Public Class Schneidefrei
         Dim Tippreihe1(13), Tippreihen1(13) As Integer
         Dim ma, mi As Integer
 
+        If Not System.Text.RegularExpressions.Regex.IsMatch(Me.TextBox1.Text, "^[0-9]{13}") Then
+            MessageBox.Show("Die Gewinnreihe muss aus 13 Ziffern bestehen.", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         Tippreihe1(1) = CInt(Me.TextBox1.Text.Substring(0, 1))
         Tippreihe1(2) = CInt(Me.TextBox1.Text.Substring(1, 1))
         Tippreihe1(3) = CInt(Me.TextBox1.Text.Substring(2, 1))
@@ -469,8 +477,8 @@ Public Class Schneidefrei
         ListBox2.Items.Clear()
 
         i = 0
-        ' Row 1 is kept without any check, and z12 starts at 1 even when AnzahlReihen is 0, so the
-        ' result always holds at least one row.
+        ' Row 1 is kept without any check, and z12 starts at 1; when AnzahlReihen is 0, z12 is
+        ' set back to 0 so the result stays empty.
         N12Tippreihen(1, 1) = Tippreihen(1, 1)
         N12Tippreihen(1, 2) = Tippreihen(1, 2)
         N12Tippreihen(1, 3) = Tippreihen(1, 3)
@@ -485,6 +493,7 @@ Public Class Schneidefrei
         N12Tippreihen(1, 12) = Tippreihen(1, 12)
         N12Tippreihen(1, 13) = Tippreihen(1, 13)
         z12 = 1
+        If AnzahlReihen < 1 Then z12 = 0
 
         VRZ = AnzahlReihen
 
