@@ -114,6 +114,11 @@ Public Class Sportwetten
                 LVItem.SubItems.Add(Quoten(i, 3).ToString)
             End If
 
+            If LVItem.SubItems.Count = 4 Then
+                LVItem.SubItems.Add("")
+                LVItem.SubItems.Add("")
+            End If
+
             LVItem.SubItems.Add(einsatz(i))
 
             If (zz(i) > zz(i + 13)) And (zz(i) > zz(i + 26)) Then
@@ -262,6 +267,11 @@ Public Class Sportwetten
 
             If (zz_21(i + 26) > zz_21(i)) And (zz_21(i + 26) > zz_21(i + 13)) Then
                 LVItem.SubItems.Add(Quoten(i, 3).ToString)
+            End If
+
+            If LVItem.SubItems.Count = 4 Then
+                LVItem.SubItems.Add("")
+                LVItem.SubItems.Add("")
             End If
 
             LVItem.SubItems.Add(einsatz(i))
