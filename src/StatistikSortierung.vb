@@ -102,7 +102,10 @@ Public Class StatistikSortierung
                 ' Whole values below 1,000,000 are padded to six characters so they compare
                 ' correctly as text, e.g. 850 becomes "000850" and 12345 becomes "012345". Larger
                 ' values keep their own length.
-                If Statistik13D(i, 20) < 100 Then
+                If Statistik13D(i, 20) < 10 Then
+                    List_Nr = "00000" + Statistik13D(i, 20)
+                End If
+                If Statistik13D(i, 20) > 9 And Statistik13D(i, 20) < 100 Then
                     List_Nr = "0000" + Statistik13D(i, 20)
                 End If
                 If Statistik13D(i, 20) > 99 And Statistik13D(i, 20) < 1000 Then
