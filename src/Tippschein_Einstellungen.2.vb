@@ -82,6 +82,7 @@ Partial Public Class Tippschein_Einstellungen
         ' Index 2 gives "...AnwenderDaten\Toto2.dat". A cleared selection gives index -1 and the
         ' name "Toto-1.dat". File number 1 must not already be open.
         FileOpen(1, OrtEigeneDateien & "AnwenderDaten\Toto" & ComboBox1.SelectedIndex.ToString & ".dat", OpenMode.Binary, OpenAccess.Read)
+        Try
         ' Positions in the VB file functions are 1-based, so 1 starts reading at the first byte.
         Seek(1, 1)
         ' Reads 120 values in file order into wert(0) to wert(119). wert must therefore hold at
@@ -91,7 +92,9 @@ Partial Public Class Tippschein_Einstellungen
             ' hold that format in this order.
             FileGetObject(1, wert(x))
         Next
-        FileClose(1)
+        Finally
+            FileClose(1)
+        End Try
 
         ' Setting Value outside a field's Minimum to Maximum throws, so every stored value must
         ' fit its field's range. Each assignment also raises that field's ValueChanged.
