@@ -22,7 +22,7 @@ Partial Public Class Tippumbau
         ' earlier run.
         Dim Umbau(15, 2) As Integer
 
-        Cursor.Current = Cursors.Default
+        Cursor.Current = Cursors.WaitCursor
         ' The list is cleared before the loop so it holds only the rows of this run, one entry per
         ' row in the order of Tippreihen.
         ListBox2.Items.Clear()
