@@ -147,7 +147,11 @@ Public Class Toto_Online_Update
             Dim zipFile As String = OrtEigeneDateien & "toto13" & Jahr_aktuell.ToString & ".zip"
             Dim extractPath As String = OrtEigeneDateien + sourceFolder
             ' ExtractToDirectory throws if the target file of any entry already exists in
-            ' OrtEigeneDateien. A file left from an earlier run therefore ends the handler here.
+            ' OrtEigeneDateien. An ew.txt left from an earlier run is removed first; any other
+            ' leftover file still ends the handler here.
+            If System.IO.File.Exists(OrtEigeneDateien & "ew.txt") Then
+                System.IO.File.Delete(OrtEigeneDateien & "ew.txt")
+            End If
             System.IO.Compression.ZipFile.ExtractToDirectory(zipFile, extractPath)
 
             Try
@@ -188,7 +192,7 @@ Public Class Toto_Online_Update
         ' laden Dreizehner Wette Statistik
         Try
             Dim Dateiname As String = GetPath() + "Statistik\" & "DWette-2020.txt"
-            Dim fs As New FileStream(Dateiname, FileMode.Open, FileAccess.Read)
+            Using fs As New FileStream(Dateiname, FileMode.Open, FileAccess.Read)
             Dim fr As New StreamReader(fs)
             Dim f As String
             Dim arr() As String
@@ -213,6 +217,7 @@ Public Class Toto_Online_Update
             AnzahlZiehungen13D = Jahr_update
             fr.Close()
             fs.Close()
+            End Using
         Catch ex As Exception
             MessageBox.Show("Beim laden der Dreizehnerwette Statistik Dateien : DWette2020.txt ist ein Fehler aufgeteten bei : " & Jahr_update.ToString & " - ", "Ladefehler", MessageBoxButtons.OK)
         End Try
@@ -229,7 +234,7 @@ Public Class Toto_Online_Update
             Do While i3 <= (Jahr_aktuell - 1)
                 Dim Dateiname As String = OrtEigeneDateien & "toto13" + i3.ToString + ".txt"
                 If IO.File.Exists(Dateiname) Then
-                    Dim fs As New FileStream(Dateiname, FileMode.Open, FileAccess.Read)
+                    Using fs As New FileStream(Dateiname, FileMode.Open, FileAccess.Read)
                     Dim fr As New StreamReader(fs)
                     Dim f As String
                     Dim arr() As String
@@ -277,6 +282,7 @@ Public Class Toto_Online_Update
                     AnzahlZiehungen13D = Jahr_update
                     fr.Close()
                     fs.Close()
+                    End Using
                 End If
                 i3 = i3 + 1
             Loop
@@ -356,7 +362,7 @@ Public Class Toto_Online_Update
         ' The prompt appears only when the year before the selected one occurs past index 40 of
         ' the link. IndexOf returns -1 when that year is absent, so no prompt is shown. With 2024
         ' selected, the search text is "2023".
-        Dim i4 As Integer = TextBox6.Text.IndexOf((NumericUpDown3.Value - 1).ToString, 1)
+        Dim i4 As Integer = TextBox6.Text.IndexOf((NumericUpDown3.Value - 1).ToString, Math.Min(1, TextBox6.Text.Length))
         If i4 > 40 Then
             If (MessageBox.Show("Wollen Sie dies wirklich? Achten Sie auf den Dateinamen und der Jahrreszahl!", "Info", MessageBoxButtons.OKCancel) = DialogResult.Cancel) Then
                 Exit Sub
@@ -474,7 +480,7 @@ Public Class Toto_Online_Update
         ' laden Dreizehner Wette Statistik
         Try
             Dim Dateiname As String = GetPath() + "Statistik\" & "DWette-2020.txt"
-            Dim fs As New FileStream(Dateiname, FileMode.Open, FileAccess.Read)
+            Using fs As New FileStream(Dateiname, FileMode.Open, FileAccess.Read)
             Dim fr As New StreamReader(fs)
             Dim f As String
             Dim arr() As String
@@ -494,6 +500,7 @@ Public Class Toto_Online_Update
             AnzahlZiehungen13D = Zaehler
             fr.Close()
             fs.Close()
+            End Using
         Catch ex As Exception
             MessageBox.Show("Beim laden der Dreizehnerwette Statistik Dateien : DWette2020.txt ist ein Fehler aufgeteten bei : " & Zaehler.ToString & " - ", "Ladefehler", MessageBoxButtons.OK)
         End Try
@@ -510,7 +517,7 @@ Public Class Toto_Online_Update
             Do While i3 <= (Jahr_update - 1)
                 Dim Dateiname As String = OrtEigeneDateien & "toto13" + i3.ToString + ".txt"
                 If IO.File.Exists(Dateiname) Then
-                    Dim fs As New FileStream(Dateiname, FileMode.Open, FileAccess.Read)
+                    Using fs As New FileStream(Dateiname, FileMode.Open, FileAccess.Read)
                     Dim fr As New StreamReader(fs)
                     Dim f As String
                     Dim arr() As String
@@ -560,6 +567,7 @@ Public Class Toto_Online_Update
                     AnzahlZiehungen13D = Zaehler
                     fr.Close()
                     fs.Close()
+                    End Using
                 End If
                 i3 = i3 + 1
             Loop
