@@ -30,7 +30,7 @@ Public Class Zusammenfügen
     Dim zeile3 As String
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         '# Variablen 
-        Dim datei1 As System.IO.FileStream
+        Dim datei1 As System.IO.FileStream = Nothing
         Dim datei2 As System.IO.BinaryReader
 
         '# Laden der ersten Datei
@@ -54,12 +54,14 @@ Public Class Zusammenfügen
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fehler beim laden", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If datei1 IsNot Nothing Then datei1.Close()
         End Try
         Cursor.Current = Cursors.Default
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         '# Variablen 
-        Dim datei1 As System.IO.FileStream
+        Dim datei1 As System.IO.FileStream = Nothing
         Dim datei2 As System.IO.BinaryReader
 
         '# Laden der zweiten Datei
@@ -82,12 +84,14 @@ Public Class Zusammenfügen
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fehler beim laden", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If datei1 IsNot Nothing Then datei1.Close()
         End Try
         Cursor.Current = Cursors.Default
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         '# Variablen 
-        Dim datei1 As FileStream
+        Dim datei1 As FileStream = Nothing
         Dim datei2 As BinaryReader
         Dim i As Integer
         Dim j As Integer
@@ -160,6 +164,8 @@ Public Class Zusammenfügen
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fehler beim laden der ersten Datei", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If datei1 IsNot Nothing Then datei1.Close()
         End Try
         '##############################zweite Datei laden###############
         Try
@@ -205,6 +211,8 @@ Public Class Zusammenfügen
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fehler beim laden der zweiten Datei", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If datei1 IsNot Nothing Then datei1.Close()
         End Try
         '###############################dritte Datei laden###############
         Try
@@ -249,6 +257,8 @@ Public Class Zusammenfügen
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fehler beim laden der dritten Datei", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If datei1 IsNot Nothing Then datei1.Close()
         End Try
 
         '#########################vierte Datei laden##################
@@ -296,6 +306,8 @@ Public Class Zusammenfügen
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fehler beim laden der vierten Datei.",
                           MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If datei1 IsNot Nothing Then datei1.Close()
         End Try
 
         '#########################fünfte Datei laden################
@@ -343,6 +355,8 @@ Public Class Zusammenfügen
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fehler beim laden der fünften Datei.",
                           MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If datei1 IsNot Nothing Then datei1.Close()
         End Try
 
         '########################## Reihen in die Liste übertragen###############
@@ -373,7 +387,7 @@ Public Class Zusammenfügen
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         '# Variablen 
-        Dim datei1 As System.IO.FileStream
+        Dim datei1 As System.IO.FileStream = Nothing
         Dim datei2 As System.IO.BinaryReader
 
         '# Laden der dritten Datei
@@ -398,12 +412,14 @@ Public Class Zusammenfügen
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fehler beim laden", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If datei1 IsNot Nothing Then datei1.Close()
         End Try
         Cursor.Current = Cursors.Default
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         '# Variablen 
-        Dim datei1 As System.IO.FileStream
+        Dim datei1 As System.IO.FileStream = Nothing
         Dim datei2 As System.IO.BinaryReader
 
         '# Laden der vierten Datei
@@ -427,12 +443,14 @@ Public Class Zusammenfügen
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fehler beim laden", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If datei1 IsNot Nothing Then datei1.Close()
         End Try
         Cursor.Current = Cursors.Default
     End Sub
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         '# Variablen 
-        Dim datei1 As System.IO.FileStream
+        Dim datei1 As System.IO.FileStream = Nothing
         Dim datei2 As System.IO.BinaryReader
 
         '# Laden der fünften Datei
@@ -456,6 +474,8 @@ Public Class Zusammenfügen
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fehler beim laden", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If datei1 IsNot Nothing Then datei1.Close()
         End Try
         Cursor.Current = Cursors.Default
     End Sub
