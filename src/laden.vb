@@ -15,7 +15,7 @@ Public Class laden
         Dim text As String
         Dim zeile As String
         Dim reader As System.IO.BinaryReader
-        Dim stream As System.IO.FileStream
+        Dim stream As System.IO.FileStream = Nothing
         Dim filename As String
 
         ListBox1.Items.Clear()
@@ -194,6 +194,7 @@ Public Class laden
             speichernvon = "laden"
 
         Catch ex As Exception
+            If stream IsNot Nothing Then stream.Close()
             MessageBox.Show(ex.Message, "Fehler beim laden", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
