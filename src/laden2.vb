@@ -25,7 +25,7 @@ Public Class laden2
                 ' The file is read in this order: an Int32 row count, one byte for the system
                 ' number, three bytes per row, nine bytes that are skipped, and then the
                 ' description text.
-                Dim fs As New FileStream(fd.FileName, FileMode.Open, FileAccess.Read)
+                Using fs As New FileStream(fd.FileName, FileMode.Open, FileAccess.Read)
                 Dim br As New BinaryReader(fs)
                 AnzahlReihen = br.ReadInt32()
                 AnzahlReihen2 = AnzahlReihen
@@ -102,6 +102,7 @@ Public Class laden2
                 ' text (UTF-8 by default).
                 Tippsystem_Text = br.ReadString()
                 fs.Close()
+                End Using
             End If
 
             ' This is set whenever no exception occurs, including when the dialog is cancelled.
