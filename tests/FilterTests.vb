@@ -58,11 +58,15 @@ Public Class FilterTests
         Assert.Equal({"27", "0", "0", "9", "9", "9"}, {F.TextBox18.Text, F.TextBox19.Text, F.TextBox20.Text, F.TextBox54.Text, F.TextBox55.Text, F.TextBox56.Text})
         F.Button46.PerformClick()
         Assert.Equal(18, AnzahlReihen2)
+        Assert.Equal(19, F.ListBox2.Items.Count)
         F.NumericUpDown1.Value = 2
         F.Button1.PerformClick()
         Assert.Equal({"Spielnummer : 11----1", "Spielnummer : 12----1"}, F.ListBox2.Items.Cast(Of String)().ToArray())
         Assert.Equal(12, AnzahlReihen2)
         Assert.Equal(12, AnzahlReihen)
+        ' Counted again on the 12 rows left, not added onto the counts of the 27.
+        F.Button46.PerformClick()
+        Assert.Equal("Spielnummer : 13----1", F.ListBox2.Items(F.ListBox2.Items.Count - 1))
     End Sub
 
     <Fact>
@@ -95,6 +99,9 @@ Public Class FilterTests
         F.Button3.PerformClick()
         F = CType(Oeffnen("Schneidefrei", "Schneidefrei"), Schneidefrei)
         Assert.Equal("1111111111000", F.TextBox1.Text)
+        AnzahlReihen = 0
+        F.Button2.PerformClick()
+        Assert.Equal(0, AnzahlReihen2)
     End Sub
 
     <Fact>
@@ -167,6 +174,18 @@ Public Class FilterTests
     End Sub
 
     <Fact>
+    Public Sub GrundtippNachPositionen_FiltertAuchDieReihenHinterDerListengrenze()
+        SystemLaden(13, Enumerable.Repeat("0000000000000", Boxgrenze).Concat({"1111111111111"}).ToArray())
+        Dim F = CType(Oeffnen("Grundtipp nach Positionen", "Grundtipp_nach_Positionen"), Grundtipp_nach_Positionen)
+        Autoloadsystem = ToJDatei(13, "1111111111111")
+        Eintrag(Application.OpenForms.OfType(Of Hauptfenster)().First(), "System laden").PerformClick()
+        F.Button7.PerformClick()
+        F.NumericUpDown1.Value = 5 : F.NumericUpDown2.Value = 5
+        Assert.Equal({Lizenz}, Meldungen(Sub() F.Button1.PerformClick()))
+        Assert.Equal("1", F.TBAnzahlReihen2.Text)
+    End Sub
+
+    <Fact>
     Public Sub StatistikA1_SpeichertUndZeigtDieGrenzen()
         Dim F = CType(Oeffnen("Statistik A1", "Statistik_A1"), Statistik_A1)
         Dim Werte = {100, 200, 300, 400, 500, 600}
@@ -192,6 +211,8 @@ Public Class FilterTests
             Assert.Equal("1", Zeile(4).Text)
             Assert.Equal(1.538, CDbl(Zeile(6).Text), 3)
             Assert.Equal(3.077, CDbl(Zeile(7).Text), 3)
+            ' Match 2 has no strict favourite: tip and odd stay empty, the stake keeps its column.
+            Assert.Equal({"", "", "0"}, {4, 5, 6}.Select(Function(n) Liste.Items(1).SubItems(n).Text))
         Next
         Assert.Equal("Grundtipp : 1", F.TextBox1.Text)
         Assert.Equal("Grundtipp : 1", F.TextBox4.Text)

@@ -55,6 +55,26 @@ Public Class GarantietabelleTests
     End Sub
 
     <Fact>
+    Public Sub Garantietabelle_FolgenWieImSystem_PrueftJedeFolgeDerReihe()
+        SystemLaden(13, System27())
+        Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
+        Fenster.RadioButton5.Checked = True
+        Assert.Empty(Meldungen(Sub() Fenster.Button46.PerformClick()))
+        ' The system's longest runs: thirteen 1s, three 0s, three 2s; outcomes without 0000 or 2222.
+        Assert.Equal("1328401", Fenster.TextBox74.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Garantietabelle_ElfSpiele_ListetDieRaenge()
+        SystemLaden(11, "11111111111", "11111111110", "11111111112")
+        Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
+        Fenster.RadioButton8.Checked = True
+        Assert.Empty(Meldungen(Sub() Fenster.Button46.PerformClick()))
+        ' Each of the 3 outcomes is hit 11 times by one row and 10 times by the other two.
+        Assert.Equal({"1", "2", "0", "0", "3", "100"}, Fenster.ListView1.Items.Cast(Of ListViewItem).Single().SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))
+    End Sub
+
+    <Fact>
     Public Sub Garantietabelle_HtmlReport_SchreibtDieTabelleNebenDasProgramm()
         SystemLaden(13, System27())
         Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)

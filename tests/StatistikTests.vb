@@ -66,6 +66,12 @@ Public Class StatistikTests
         Assert.Equal("321", Reihenfolge(Fenster.Button6))
         Assert.Equal("123", Reihenfolge(Fenster.Button1))
         Assert.Equal("213", Reihenfolge(Fenster.Button2))
+        ' A one-digit GK1 gets a six-character key too, so it sorts before a two-digit one.
+        Aktualisieren(True, 1, Ziehung(1, Jahr, 10, "1111111111111", 0, "50"), Ziehung(2, Jahr, 12, "1111111111111", 0, "5"))
+        Fenster = CType(Oeffnen("Statistik sortieren", "StatistikSortierung"), StatistikSortierung)
+        Fenster.Button3.PerformClick()
+        Assert.Equal("21", Reihenfolge(Fenster.Button2))
+        Assert.Equal({"000005", "000050"}, Fenster.ListView1.Items.Cast(Of ListViewItem)().Select(Function(z) z.Text))
     End Sub
 
     <Fact>
