@@ -5,7 +5,7 @@ Public Class Favoritenzahlen
     ''' Button1_Click has shortened them.
     ''' </summary>
     Private Sub aktualisiere_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles aktualisiere.Click
-        Call Gewinnermittlung_Load(sender, e)
+        Call Favoritenzahlen_Load(sender, e)
     End Sub
 
     Dim wert(0 To 15) As Byte
@@ -16,7 +16,7 @@ Public Class Favoritenzahlen
     Dim imz(0 To 15, 0 To 2) As Integer
     Dim im(0 To 15, 0 To 2) As Byte
 
-    Private Sub Gewinnermittlung_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Favoritenzahlen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
         ListBox1.Items.Clear()
         ' Cleared first because aktualisiere reruns this handler; without the reset every refresh

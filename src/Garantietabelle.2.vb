@@ -89,7 +89,7 @@ Partial Public Class Garantietabelle
     ''' Counts tips per match and per row, lists the first rows, and classifies every match as
     ''' banker, two-way or three-way. All results go into the text boxes.
     ''' </summary>
-    Private Sub Gewinnermittlung_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Garantietabelle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim RT, i, j As Integer
         Dim T As String
 

@@ -370,7 +370,7 @@ Public Class Schneidefrei
     End Sub
 
 
-    Private Sub Tendenzsumme_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Schneidefrei_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Tippmessage As String
         Dim j, i As Integer
 

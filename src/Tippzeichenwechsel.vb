@@ -205,7 +205,7 @@ Public Class Tippzeichenwechsel
     ''' Lists at most Boxgrenze rows, each with its number. The count text shows the full
     ''' AnzahlReihen.
     ''' </summary>
-    Private Sub Tendenzsumme_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Tippzeichenwechsel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim r, spiel As Integer
         Call Formularoptik()
 

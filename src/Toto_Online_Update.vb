@@ -299,7 +299,7 @@ Public Class Toto_Online_Update
 
     End Sub
 
-    Private Sub Lotto_Online_Update_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Toto_Online_Update_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         TextBox5.Text = "Aktuelle Ziehung : " + AnzahlZiehungen13D.ToString
         ' The control accepts values from 2021 to 2100 only. Any other year throws, and this line

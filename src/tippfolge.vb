@@ -189,7 +189,7 @@ Public Class Tippfolge
     ''' <summary>
     ''' Same listing as aktualisieren_Click, run when the form opens.
     ''' </summary>
-    Private Sub Tendenzsumme_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Tippfolge_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i, j As Integer
         Dim laengeges As String
         ListBox1.Items.Clear()
