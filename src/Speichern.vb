@@ -145,7 +145,7 @@ Public Class speichern
     ''' <summary>
     ''' Same listing as on load, so rows changed while the form is open show up.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles aktualisieren.Click
+    Private Sub aktualisieren_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles aktualisieren.Click
         Dim zeile As String
         Dim j As Integer
 

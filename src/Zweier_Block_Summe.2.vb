@@ -5,7 +5,7 @@ Partial Public Class Zweier_Block_Summe
     ''' Toggles one field of the first grid per click. The control's Tag picks the entry in TB, and
     ''' the flag and the back color change together.
     ''' </summary>
-    Private Sub TextBox217_TextChanged(sender As Object, e As EventArgs) Handles _
+    Private Sub TB_Click(sender As Object, e As EventArgs) Handles _
                                                                 TB109.Click,
                                                                 TB110.Click,
                                                                 TB111.Click,
@@ -93,7 +93,7 @@ Partial Public Class Zweier_Block_Summe
     ''' Same toggle for the second grid, writing to TB2_ instead of TB. The order of the Handles
     ''' list has no effect on behavior.
     ''' </summary>
-    Private Sub TexTBox217_TextChanged2(sender As Object, e As EventArgs) Handles _
+    Private Sub TB2_Click(sender As Object, e As EventArgs) Handles _
             TB2_111.Click,
             TB2_112.Click,
             TB2_113.Click,
