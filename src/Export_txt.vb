@@ -65,10 +65,10 @@ Public Class Export_txt
 
             Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
-            Dim objStreamWriter As IO.FileStream
+            Dim objFileStream As IO.FileStream
             ' FileMode.Create overwrites an existing file of the same name.
-            objStreamWriter = New IO.FileStream(SaveFileDialog1.FileName, IO.FileMode.Create, IO.FileAccess.ReadWrite)
-            Dim y As New IO.StreamWriter(objStreamWriter)
+            objFileStream = New IO.FileStream(SaveFileDialog1.FileName, IO.FileMode.Create, IO.FileAccess.ReadWrite)
+            Dim sw As New IO.StreamWriter(objFileStream)
 
 
             ' Unlike the display, the export ignores Boxgrenze and writes all AnzahlReihen2 rows.
@@ -83,15 +83,15 @@ Public Class Export_txt
                 Next
                 ' The last row gets no CR/LF, so the file has no trailing line break.
                 If iloop = AnzahlReihen2 Then
-                    y.Write(tipp)
+                    sw.Write(tipp)
                 Else
-                    y.Write(tipp & Chr(13) & Chr(10))
+                    sw.Write(tipp & Chr(13) & Chr(10))
                 End If
             Next iloop
-            ' Closing y flushes its buffered text into the file stream; closing the stream first
+            ' Closing sw flushes its buffered text into the file stream; closing the stream first
             ' would lose that text.
-            y.Close()
-            objStreamWriter.Close()
+            sw.Close()
+            objFileStream.Close()
 
         End If
         ' This runs on cancel too, because it sits outside the If.
@@ -116,9 +116,9 @@ Public Class Export_txt
 
             Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
-            Dim objStreamWriter As IO.FileStream
-            objStreamWriter = New IO.FileStream(SaveFileDialog1.FileName, IO.FileMode.Create, IO.FileAccess.ReadWrite)
-            Dim y As New IO.StreamWriter(objStreamWriter)
+            Dim objFileStream As IO.FileStream
+            objFileStream = New IO.FileStream(SaveFileDialog1.FileName, IO.FileMode.Create, IO.FileAccess.ReadWrite)
+            Dim sw As New IO.StreamWriter(objFileStream)
 
             For iloop = 1 To AnzahlReihen2
                 tipp = Tippreihen2(iloop, 1)
@@ -128,13 +128,13 @@ Public Class Export_txt
                     tipp = tipp & ";" & Tippreihen2(iloop, i2)
                 Next
                 If iloop = AnzahlReihen2 Then
-                    y.Write(tipp)
+                    sw.Write(tipp)
                 Else
-                    y.Write(tipp & Chr(13) & Chr(10))
+                    sw.Write(tipp & Chr(13) & Chr(10))
                 End If
             Next iloop
-            y.Close()
-            objStreamWriter.Close()
+            sw.Close()
+            objFileStream.Close()
 
 
         End If
@@ -159,9 +159,9 @@ Public Class Export_txt
 
             Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
-            Dim objStreamWriter As IO.FileStream
-            objStreamWriter = New IO.FileStream(SaveFileDialog1.FileName, IO.FileMode.Create, IO.FileAccess.ReadWrite)
-            Dim y As New IO.StreamWriter(objStreamWriter)
+            Dim objFileStream As IO.FileStream
+            objFileStream = New IO.FileStream(SaveFileDialog1.FileName, IO.FileMode.Create, IO.FileAccess.ReadWrite)
+            Dim sw As New IO.StreamWriter(objFileStream)
 
             For iloop = 1 To AnzahlReihen2
                 tipp = Tippreihen2(iloop, 1)
@@ -171,13 +171,13 @@ Public Class Export_txt
                     tipp = tipp & Tippreihen2(iloop, i2)
                 Next
                 If iloop = AnzahlReihen2 Then
-                    y.Write(tipp)
+                    sw.Write(tipp)
                 Else
-                    y.Write(tipp & Chr(13) & Chr(10))
+                    sw.Write(tipp & Chr(13) & Chr(10))
                 End If
             Next iloop
-            y.Close()
-            objStreamWriter.Close()
+            sw.Close()
+            objFileStream.Close()
 
         End If
         Cursor.Current = Cursors.Default

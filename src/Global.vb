@@ -188,41 +188,41 @@ Partial Public Class [Global]
 
         ' FileMode.Create overwrites any existing report of the same name.
         Dim FS As New System.IO.FileStream(Filename, System.IO.FileMode.Create, System.IO.FileAccess.ReadWrite)
-        Dim SR As New System.IO.StreamWriter(FS)
+        Dim SW As New System.IO.StreamWriter(FS)
         Try
 
         sLine = "<HTML>"
-        SR.WriteLine(sLine)
+        SW.WriteLine(sLine)
         sLine = "<HEAD>"
-        SR.WriteLine(sLine)
+        SW.WriteLine(sLine)
         sLine = "<TITLE>" & Seitentitel & "</TITLE>"
-        SR.WriteLine(sLine)
+        SW.WriteLine(sLine)
         sLine = "</HEAD>"
-        SR.WriteLine(sLine)
+        SW.WriteLine(sLine)
         sLine = "<BODY TEXT=#000000 BGCOLOR=#FFFFFF>"
-        SR.WriteLine(sLine)
+        SW.WriteLine(sLine)
         sLine = "<FONT NAME=""ARIAL"">"
-        SR.WriteLine(sLine)
+        SW.WriteLine(sLine)
         sLine = "<H3 align=""center"">" & Ueberschrift & "</H3>"
-        SR.WriteLine(sLine)
+        SW.WriteLine(sLine)
 
         'Tabelle mit allen Berechnungen drin-------------------------------------------
         sLine = "<TABLE  align=""center"" WIDTH=75% CELLPADDING=1 CELLSPACING=1 BORDER=5 bgcolor=""#FFFFFF"" font size=""2"" face=""Arial, Helvetica, sans-serif"">"
-        SR.WriteLine(sLine)
+        SW.WriteLine(sLine)
 
         sLine = "<tr>"
-        SR.WriteLine(sLine)
+        SW.WriteLine(sLine)
         For x = 1 To Spalten
             ' Header cells are written as they stand, without passing through txt2html.
             sLine = "<td>" & HtmlWerte(0, x).ToString & "</td>"
-            SR.WriteLine(sLine)
+            SW.WriteLine(sLine)
         Next
         sLine = "</tr>"
-        SR.WriteLine(sLine)
+        SW.WriteLine(sLine)
 
         For x = 1 To Reihen
             sLine = "<tr>"
-            SR.WriteLine(sLine)
+            SW.WriteLine(sLine)
             For y = 1 To Spalten
                 sLine = "<td>"
                 ' Empty cells get a non-breaking space so the cell is still drawn with its border.
@@ -232,32 +232,32 @@ Partial Public Class [Global]
                     sLine += (txt2html(HtmlWerte(x, y)))
                 End If
                 sLine += ("</td>")
-                SR.WriteLine(sLine)
+                SW.WriteLine(sLine)
             Next
             sLine = "</tr>"
-            SR.WriteLine(sLine)
+            SW.WriteLine(sLine)
         Next
 
         sLine = "</table></font>"
-        SR.WriteLine(sLine)
+        SW.WriteLine(sLine)
 
         ' The day, month and year are joined with dots and have no leading zeros.
         sLine = "<P align=""center"" ><B>" & _
                 "www.tippreport.example  " & Date.Now.Day.ToString & "." & _
                 Date.Now.Month.ToString & "." & Date.Now.Year.ToString & _
                 "</B></P>"
-        SR.WriteLine(sLine)
+        SW.WriteLine(sLine)
         '-----------------------------------------------------------------------------
 
         sLine = "</BODY>"
-        SR.Write(sLine)
+        SW.Write(sLine)
         sLine = "</HTML>"
-        SR.Write(sLine)
+        SW.Write(sLine)
 
         Finally
         ' The writer is closed first so its buffered text is flushed before the file stream
         ' closes.
-        SR.Close()
+        SW.Close()
         FS.Close()
         End Try
 

@@ -62,10 +62,10 @@ Public Class Grundtipp_nach_Positionen
         ' or 0–15, or a line that is not a number, throws here because this read has no Try.
         If System.IO.File.Exists(pfad) Then
             Dim fs As New System.IO.FileStream(pfad, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            Dim swWrite As New System.IO.StreamReader(fs)
-            NumericUpDown1.Value = CInt(swWrite.ReadLine)
-            NumericUpDown2.Value = CInt(swWrite.ReadLine)
-            swWrite.Close()
+            Dim srRead As New System.IO.StreamReader(fs)
+            NumericUpDown1.Value = CInt(srRead.ReadLine)
+            NumericUpDown2.Value = CInt(srRead.ReadLine)
+            srRead.Close()
             fs.Close()
         End If
         Cursor.Current = Cursors.Default ' Cursor wieder normal setzen

@@ -56,14 +56,14 @@ Public Class K_Spezial6_12erGrundtipp
             myStore = IsolatedStorageFile.GetUserStoreForAssembly()
 
             Dim myStream As New IsolatedStorageFileStream("12erGrundtipp.dat", FileMode.Create, myStore)
-            Dim reader As New BinaryWriter(myStream)
+            Dim writer As New BinaryWriter(myStream)
 
 
-            reader.Write(TextBox216.Text) ' 1
+            writer.Write(TextBox216.Text) ' 1
 
 
             ' Closing the writer also closes the isolated storage stream.
-            reader.Close()
+            writer.Close()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -93,11 +93,11 @@ Public Class K_Spezial6_12erGrundtipp
 
             Dim fs As FileStream = New FileStream(SaveFileDialog.FileName, FileMode.Create, FileAccess.ReadWrite)
 
-            Dim reader As New BinaryWriter(fs)
+            Dim writer As New BinaryWriter(fs)
 
 
-            reader.Write(AnzahlReihen2)      ' 1
-            reader.Write(SystemZahl)         ' 2
+            writer.Write(AnzahlReihen2)      ' 1
+            writer.Write(SystemZahl)         ' 2
 
             For i = 1 To AnzahlReihen2
 
@@ -112,29 +112,29 @@ Public Class K_Spezial6_12erGrundtipp
                     If Tippreihe2 = Vs(j) Then Ziffer2 = j
                     If Tippreihe3 = Vs(j) Then Ziffer3 = j
                 Next
-                reader.Write(Ziffer1)    ' 3
-                reader.Write(Ziffer2)    ' 4
-                reader.Write(Ziffer3)    ' 5
+                writer.Write(Ziffer1)    ' 3
+                writer.Write(Ziffer2)    ' 4
+                writer.Write(Ziffer3)    ' 5
 
             Next i
 
             ' Nine more bytes follow the rows, before the text.
-            reader.Write(Ziffer1)
-            reader.Write(Ziffer1)
-            reader.Write(Ziffer1)
-            reader.Write(Ziffer1)
-            reader.Write(Ziffer1)
-            reader.Write(Ziffer1)
-            reader.Write(Ziffer1)
-            reader.Write(Ziffer1)
-            reader.Write(Ziffer1)
+            writer.Write(Ziffer1)
+            writer.Write(Ziffer1)
+            writer.Write(Ziffer1)
+            writer.Write(Ziffer1)
+            writer.Write(Ziffer1)
+            writer.Write(Ziffer1)
+            writer.Write(Ziffer1)
+            writer.Write(Ziffer1)
+            writer.Write(Ziffer1)
 
             ' BinaryWriter.Write(String) throws on Nothing, so an empty string is written instead.
             If Tippsystem_Text = Nothing Then Tippsystem_Text = ""
-            reader.Write(Tippsystem_Text)
+            writer.Write(Tippsystem_Text)
 
 
-            reader.Close()
+            writer.Close()
 
             fs.Close()
 
