@@ -52,13 +52,11 @@ Partial Public Class Quotex13
         ListBox1.Items.Clear()
         Cursor.Current = Cursors.WaitCursor
         Dim x As String
-        Dim anzahl_reihen As Integer = AnzahlReihen
-        For i As Integer = 1 To anzahl_reihen
+        For i As Integer = 1 To AnzahlReihen
             If i > Boxgrenze Then Exit For
             x = ""
-            Dim system_zahl As Integer = SystemZahl
             Dim j As Integer
-            For j = 1 To system_zahl
+            For j = 1 To SystemZahl
                 x = x & Tippreihen(i, j).ToString & " "
             Next
             Me.ListBox1.Items.Add("Nr.: " & i.ToString & " - " & x)

@@ -470,15 +470,12 @@ Partial Public Class Quotex_5500_21
         ' The loop runs on the UI thread, and the wait cursor stays until the reset at the end.
         Cursor.Current = Cursors.WaitCursor
         Dim x As String
-        ' The row count is read once. The loop stops at Boxgrenze, so the list can hold fewer
-        ' entries than the count shown below.
-        Dim anzahl_reihen As Integer = AnzahlReihen
-        For i As Integer = 1 To anzahl_reihen
+        ' The loop stops at Boxgrenze, so the list can hold fewer entries than the count shown below.
+        For i As Integer = 1 To AnzahlReihen
             If i > Boxgrenze Then Exit For
             x = ""
-            Dim system_zahl As Integer = SystemZahl
             Dim j As Integer
-            For j = 1 To system_zahl
+            For j = 1 To SystemZahl
                 ' Tippreihen is indexed from 1 in both dimensions. With SystemZahl 3 and row 2
                 ' holding 1, 0, 2, the entry reads "Nr.: 2 - 1 0 2 " with a trailing space.
                 x = x & Tippreihen(i, j).ToString & " "
