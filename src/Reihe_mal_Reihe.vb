@@ -8,9 +8,6 @@ Public Class Reihe_mal_Reihe
     Private AnzahlReihenv2 As Integer
     Private Systemzahlv1 As Integer
     Private Systemzahlv2 As Integer
-    Private zeile1 As String
-    Private zeile2 As String
-    Private zeile3 As String
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
@@ -119,9 +116,6 @@ Public Class Reihe_mal_Reihe
                 sz1 = br.ReadByte
                 sz2 = br.ReadByte
                 sz3 = br.ReadByte
-                zeile1 = Vs(sz1)
-                zeile2 = Vs(sz2)
-                zeile3 = Vs(sz3)
                 Tippreihen1(r, 1) = CInt(Vs(sz1).Substring(0, 1))
                 Tippreihen1(r, 2) = CInt(Vs(sz1).Substring(1, 1))
                 Tippreihen1(r, 3) = CInt(Vs(sz1).Substring(2, 1))
@@ -178,9 +172,6 @@ Public Class Reihe_mal_Reihe
                 sz1 = br.ReadByte
                 sz2 = br.ReadByte
                 sz3 = br.ReadByte
-                zeile1 = Vs(sz1)
-                zeile2 = Vs(sz2)
-                zeile3 = Vs(sz3)
                 TippreihenSys2(r, 1) = CInt(Vs(sz1).Substring(0, 1))
                 TippreihenSys2(r, 2) = CInt(Vs(sz1).Substring(1, 1))
                 TippreihenSys2(r, 3) = CInt(Vs(sz1).Substring(2, 1))

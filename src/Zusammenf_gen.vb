@@ -25,9 +25,6 @@ Public Class Zusammenfügen
     Dim Tippsystem_TextV3 As Integer
     Dim Tippsystem_TextV4 As Integer
     Dim Tippsystem_TextV5 As Integer
-    Dim zeile1 As String
-    Dim zeile2 As String
-    Dim zeile3 As String
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         '# Variablen 
         Dim datei1 As System.IO.FileStream = Nothing
@@ -133,9 +130,6 @@ Public Class Zusammenfügen
                 k = datei2.ReadByte
                 l = datei2.ReadByte
 
-                zeile1 = Vs(j)
-                zeile2 = Vs(k)
-                zeile3 = Vs(l)
 
                 ' The first five characters of each Vs entry are taken as single digits, so three
                 ' entries give the 15 columns of one row. A non-digit makes CInt throw. The import
@@ -183,9 +177,6 @@ Public Class Zusammenfügen
                 k = datei2.ReadByte
                 l = datei2.ReadByte
 
-                zeile1 = Vs(j)
-                zeile2 = Vs(k)
-                zeile3 = Vs(l)
 
                 Tippreihen2(i, 1) = CInt(Vs(j).Substring(0, 1))
                 Tippreihen2(i, 2) = CInt(Vs(j).Substring(1, 1))
@@ -231,9 +222,6 @@ Public Class Zusammenfügen
                     k = datei2.ReadByte
                     l = datei2.ReadByte
 
-                    zeile1 = Vs(j)
-                    zeile2 = Vs(k)
-                    zeile3 = Vs(l)
 
                     Tippreihen2(i, 1) = CInt(Vs(j).Substring(0, 1))
                     Tippreihen2(i, 2) = CInt(Vs(j).Substring(1, 1))
@@ -278,9 +266,6 @@ Public Class Zusammenfügen
                     k = datei2.ReadByte
                     l = datei2.ReadByte
 
-                    zeile1 = Vs(j)
-                    zeile2 = Vs(k)
-                    zeile3 = Vs(l)
 
                     Tippreihen2(i, 1) = CInt(Vs(j).Substring(0, 1))
                     Tippreihen2(i, 2) = CInt(Vs(j).Substring(1, 1))
@@ -327,9 +312,6 @@ Public Class Zusammenfügen
                     k = datei2.ReadByte
                     l = datei2.ReadByte
 
-                    zeile1 = Vs(j)
-                    zeile2 = Vs(k)
-                    zeile3 = Vs(l)
 
                     Tippreihen2(i, 1) = CInt(Vs(j).Substring(0, 1))
                     Tippreihen2(i, 2) = CInt(Vs(j).Substring(1, 1))
