@@ -50,7 +50,6 @@ Public Class Export_txt
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim iloop As Integer
         Dim tipp As String
-        Dim zeile As Integer
         ' All three checks must pass. The first failing one shows its message and ends the export.
         If Not registriert_CB(3) Then MessageBox.Show("Sie sind dazu nicht autorisiert! Diese Funktion ist kostenpflichtig.", "Information", MessageBoxButtons.OK) : Exit Sub
         If Garantiesystemcheck Then MessageBox.Show("Es ist nicht möglich Garantiesystme zu exportieren! Starten Sie evtl. die Software neu.", "Information", MessageBoxButtons.OK) : Exit Sub
@@ -103,7 +102,6 @@ Public Class Export_txt
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim iloop As Integer
         Dim tipp As String
-        Dim zeile As Integer
         If Not registriert_CB(3) Then MessageBox.Show("Sie sind dazu nicht autorisiert! Diese Funktion ist kostenpflichtig.", "Information", MessageBoxButtons.OK) : Exit Sub
         If Garantiesystemcheck Then MessageBox.Show("Es ist nicht möglich Garantiesystme zu exportieren! Starten Sie evtl. die Software neu.", "Information", MessageBoxButtons.OK) : Exit Sub
         If registriert = False Then MessageBox.Show("Diese Version ist noch nicht registriert", "Information", MessageBoxButtons.OK) : Exit Sub
@@ -145,7 +143,6 @@ Public Class Export_txt
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim iloop As Integer
         Dim tipp As String
-        Dim zeile As Integer
         If Not registriert_CB(3) Then MessageBox.Show("Sie sind dazu nicht autorisiert! Diese Funktion ist kostenpflichtig.", "Information", MessageBoxButtons.OK) : Exit Sub
         If Garantiesystemcheck Then MessageBox.Show("Es ist nicht möglich Garantiesystme zu exportieren! Starten Sie evtl. die Software neu.", "Information", MessageBoxButtons.OK) : Exit Sub
         If registriert = False Then MessageBox.Show("Diese Version ist noch nicht registriert", "Information", MessageBoxButtons.OK) : Exit Sub

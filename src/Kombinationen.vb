@@ -42,7 +42,6 @@ Public Class Kombinationen
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
     
-        Dim sp As Int32
         Dim sz As Int32
 
         Dim reiH(19) As Int32
@@ -375,10 +374,6 @@ Public Class Kombinationen
         Dim sp1 As Int32
         Dim sp2 As Int32
         Dim sp3 As Int32
-        Dim sp4 As Int32
-        Dim sp5 As Int32
-        Dim sp6 As Int32
-        Dim sz As Int32
 
 
         ' With no rows the method ends before the view buttons are enabled, so they stay disabled.
@@ -443,7 +438,6 @@ Public Class Kombinationen
         Dim sp2 As Int32
         Dim sp3 As Int32
         Dim sp4 As Int32
-        Dim sp5 As Int32
 
         Dim sp7 As Int32
         Dim sp8 As Int32
@@ -452,7 +446,6 @@ Public Class Kombinationen
         Dim sz As Int32
 
 
-        Dim spa As Int32
 
         Dim s As String
 
@@ -566,7 +559,6 @@ Public Class Kombinationen
 
         Dim sp1 As Int32
         Dim sp2 As Int32
-        Dim sp3 As Int32
         Dim sz As Int32
 
 
@@ -579,7 +571,6 @@ Public Class Kombinationen
         Dim s As String
         Dim sa1 As Int32
         Dim sa2 As Int32
-        Dim spa As Int32
 
 
         Cursor.Current = Cursors.WaitCursor
@@ -762,7 +753,6 @@ Public Class Kombinationen
         Dim sa4 As Int32
         Dim sa5 As Int32
         Dim sa6 As Int32
-        Dim spa As Int32
         Dim sz As Int32
 
 

@@ -441,7 +441,7 @@ Public Class Schneidefrei
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim VRZ, h, i, j, k As Integer
+        Dim VRZ, h, i, k As Integer
         Dim Quersumme(15) As Integer
         Dim Tippmessage As String
         Dim z As Integer

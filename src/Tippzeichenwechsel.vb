@@ -1,13 +1,12 @@
 Public Class Tippzeichenwechsel
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim i, r, anz, rz2, RZ3 As Integer
+        Dim r, anz, rz2, RZ3 As Integer
         ' Entries 1 to anz are filled, and entry 0 is not used.
         Dim zusammen(15) As Integer
         Dim zeile As String
         Dim spiel, zaehler As Integer
         Dim Spiel2(15) As Integer
-        Dim robo As Integer
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
         ListBox2.Items.Clear()
 
