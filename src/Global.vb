@@ -191,74 +191,74 @@ Partial Public Class [Global]
         Dim SW As New System.IO.StreamWriter(FS)
         Try
 
-        sLine = "<HTML>"
-        SW.WriteLine(sLine)
-        sLine = "<HEAD>"
-        SW.WriteLine(sLine)
-        sLine = "<TITLE>" & Seitentitel & "</TITLE>"
-        SW.WriteLine(sLine)
-        sLine = "</HEAD>"
-        SW.WriteLine(sLine)
-        sLine = "<BODY TEXT=#000000 BGCOLOR=#FFFFFF>"
-        SW.WriteLine(sLine)
-        sLine = "<FONT NAME=""ARIAL"">"
-        SW.WriteLine(sLine)
-        sLine = "<H3 align=""center"">" & Ueberschrift & "</H3>"
-        SW.WriteLine(sLine)
-
-        'Tabelle mit allen Berechnungen drin-------------------------------------------
-        sLine = "<TABLE  align=""center"" WIDTH=75% CELLPADDING=1 CELLSPACING=1 BORDER=5 bgcolor=""#FFFFFF"" font size=""2"" face=""Arial, Helvetica, sans-serif"">"
-        SW.WriteLine(sLine)
-
-        sLine = "<tr>"
-        SW.WriteLine(sLine)
-        For x = 1 To Spalten
-            ' Header cells are written as they stand, without passing through txt2html.
-            sLine = "<td>" & HtmlWerte(0, x).ToString & "</td>"
+            sLine = "<HTML>"
             SW.WriteLine(sLine)
-        Next
-        sLine = "</tr>"
-        SW.WriteLine(sLine)
+            sLine = "<HEAD>"
+            SW.WriteLine(sLine)
+            sLine = "<TITLE>" & Seitentitel & "</TITLE>"
+            SW.WriteLine(sLine)
+            sLine = "</HEAD>"
+            SW.WriteLine(sLine)
+            sLine = "<BODY TEXT=#000000 BGCOLOR=#FFFFFF>"
+            SW.WriteLine(sLine)
+            sLine = "<FONT NAME=""ARIAL"">"
+            SW.WriteLine(sLine)
+            sLine = "<H3 align=""center"">" & Ueberschrift & "</H3>"
+            SW.WriteLine(sLine)
 
-        For x = 1 To Reihen
+            'Tabelle mit allen Berechnungen drin-------------------------------------------
+            sLine = "<TABLE  align=""center"" WIDTH=75% CELLPADDING=1 CELLSPACING=1 BORDER=5 bgcolor=""#FFFFFF"" font size=""2"" face=""Arial, Helvetica, sans-serif"">"
+            SW.WriteLine(sLine)
+
             sLine = "<tr>"
             SW.WriteLine(sLine)
-            For y = 1 To Spalten
-                sLine = "<td>"
-                ' Empty cells get a non-breaking space so the cell is still drawn with its border.
-                If HtmlWerte(x, y) = "" Then
-                    sLine += ("&nbsp;")
-                Else
-                    sLine += (txt2html(HtmlWerte(x, y)))
-                End If
-                sLine += ("</td>")
+            For x = 1 To Spalten
+                ' Header cells are written as they stand, without passing through txt2html.
+                sLine = "<td>" & HtmlWerte(0, x).ToString & "</td>"
                 SW.WriteLine(sLine)
             Next
             sLine = "</tr>"
             SW.WriteLine(sLine)
-        Next
 
-        sLine = "</table></font>"
-        SW.WriteLine(sLine)
+            For x = 1 To Reihen
+                sLine = "<tr>"
+                SW.WriteLine(sLine)
+                For y = 1 To Spalten
+                    sLine = "<td>"
+                    ' Empty cells get a non-breaking space so the cell is still drawn with its border.
+                    If HtmlWerte(x, y) = "" Then
+                        sLine += ("&nbsp;")
+                    Else
+                        sLine += (txt2html(HtmlWerte(x, y)))
+                    End If
+                    sLine += ("</td>")
+                    SW.WriteLine(sLine)
+                Next
+                sLine = "</tr>"
+                SW.WriteLine(sLine)
+            Next
 
-        ' The day, month and year are joined with dots and have no leading zeros.
-        sLine = "<P align=""center"" ><B>" & _
-                "www.tippreport.example  " & Date.Now.Day.ToString & "." & _
-                Date.Now.Month.ToString & "." & Date.Now.Year.ToString & _
-                "</B></P>"
-        SW.WriteLine(sLine)
-        '-----------------------------------------------------------------------------
+            sLine = "</table></font>"
+            SW.WriteLine(sLine)
 
-        sLine = "</BODY>"
-        SW.Write(sLine)
-        sLine = "</HTML>"
-        SW.Write(sLine)
+            ' The day, month and year are joined with dots and have no leading zeros.
+            sLine = "<P align=""center"" ><B>" & _
+                    "www.tippreport.example  " & Date.Now.Day.ToString & "." & _
+                    Date.Now.Month.ToString & "." & Date.Now.Year.ToString & _
+                    "</B></P>"
+            SW.WriteLine(sLine)
+            '-----------------------------------------------------------------------------
+
+            sLine = "</BODY>"
+            SW.Write(sLine)
+            sLine = "</HTML>"
+            SW.Write(sLine)
 
         Finally
-        ' The writer is closed first so its buffered text is flushed before the file stream
-        ' closes.
-        SW.Close()
-        FS.Close()
+            ' The writer is closed first so its buffered text is flushed before the file stream
+            ' closes.
+            SW.Close()
+            FS.Close()
         End Try
 
     End Sub

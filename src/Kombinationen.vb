@@ -899,31 +899,31 @@ Public Class Kombinationen
             Dim file As New System.IO.StreamWriter(fs)
 
             Try
-            sz = 0
-            For sp1 = 1 To 11
-                For sp2 = 0 To 2
-                    For sp3 = sp1 + 1 To 12
-                        For sp4 = 0 To 2
-                            For sp5 = sp3 + 1 To 13
-                                For sp6 = 0 To 2
-                                    sz = sz + 1
-                                    ' Writes "label,rank" lines in the order z2z currently holds.
-                                    ' All 7722 entries must be filled, as they are after the
-                                    ' sorted triple view. An entry that is still Nothing makes
-                                    ' ToString throw.
-                                    file.WriteLine(z2z(sz).ToString + "," + sz.ToString)
+                sz = 0
+                For sp1 = 1 To 11
+                    For sp2 = 0 To 2
+                        For sp3 = sp1 + 1 To 12
+                            For sp4 = 0 To 2
+                                For sp5 = sp3 + 1 To 13
+                                    For sp6 = 0 To 2
+                                        sz = sz + 1
+                                        ' Writes "label,rank" lines in the order z2z currently holds.
+                                        ' All 7722 entries must be filled, as they are after the
+                                        ' sorted triple view. An entry that is still Nothing makes
+                                        ' ToString throw.
+                                        file.WriteLine(z2z(sz).ToString + "," + sz.ToString)
+                                    Next
                                 Next
                             Next
                         Next
                     Next
                 Next
-            Next
 
             Finally
-            ' Closing the writer flushes the buffered lines. Without it, the file can be left
-            ' incomplete.
-            file.Close()
-            fs.Close()
+                ' Closing the writer flushes the buffered lines. Without it, the file can be left
+                ' incomplete.
+                file.Close()
+                fs.Close()
             End Try
      
         End If

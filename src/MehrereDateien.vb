@@ -26,16 +26,16 @@ Public Class MehrereDateien
                 Dim Anzahl As Integer = filenamen.Length
                 For i = 1 To Anzahl
                     Using fs As New FileStream(filenamen(i - 1), FileMode.Open, FileAccess.Read)
-                    Using r As New BinaryReader(fs)
-                    TextBox1.AppendText(filenamen(i - 1) + Chr(13) + Chr(10))
+                        Using r As New BinaryReader(fs)
+                            TextBox1.AppendText(filenamen(i - 1) + Chr(13) + Chr(10))
 
-                    ' A system file starts with a 32-bit row count followed by one byte. Only this
-                    ' header is read here; the rows are read when merging.
-                    AnzahlReihenv(i) = r.ReadInt32
-                    Systemzahlv(i) = r.ReadByte
-                    r.Close()
-                    fs.Close()
-                    End Using
+                            ' A system file starts with a 32-bit row count followed by one byte. Only this
+                            ' header is read here; the rows are read when merging.
+                            AnzahlReihenv(i) = r.ReadInt32
+                            Systemzahlv(i) = r.ReadByte
+                            r.Close()
+                            fs.Close()
+                        End Using
                     End Using
                     ' This is a running total: for example, files with 27 and 81 rows give 108.
                     AnzahlReihenv(0) += AnzahlReihenv(i)
@@ -58,44 +58,44 @@ Public Class MehrereDateien
         Try
             For n As Integer = 1 To AnzahlSysteme
                 Using fs As New FileStream(filenamen(n - 1), FileMode.Open, FileAccess.Read)
-                Using r As New BinaryReader(fs)
-                ' Skip the five header bytes so the reader sits on the first row. This must match
-                ' the header layout read in Button1_Click.
-                r.ReadInt32()
-                r.ReadByte()
-                ' The row count comes from the earlier load, not from this read, so the files must
-                ' be unchanged since then.
-                For i As Integer = 1 To AnzahlReihenv(n)
-                    ' Numbering continues across files: after a first file of 27 rows, the second
-                    ' file starts at row 28.
-                    Anzahlr += 1
-                    Dim a As Integer = r.ReadByte
-                    Dim b As Integer = r.ReadByte
-                    Dim c As Integer = r.ReadByte
+                    Using r As New BinaryReader(fs)
+                        ' Skip the five header bytes so the reader sits on the first row. This must match
+                        ' the header layout read in Button1_Click.
+                        r.ReadInt32()
+                        r.ReadByte()
+                        ' The row count comes from the earlier load, not from this read, so the files must
+                        ' be unchanged since then.
+                        For i As Integer = 1 To AnzahlReihenv(n)
+                            ' Numbering continues across files: after a first file of 27 rows, the second
+                            ' file starts at row 28.
+                            Anzahlr += 1
+                            Dim a As Integer = r.ReadByte
+                            Dim b As Integer = r.ReadByte
+                            Dim c As Integer = r.ReadByte
 
-                    ' Each row is three bytes. Each byte picks an entry of Vs whose first five
-                    ' characters are digits, giving tips 1-5, 6-10 and 11-15.
-                    Tippreihen2(Anzahlr, 1) = CInt(Vs(a).Substring(0, 1))
-                    Tippreihen2(Anzahlr, 2) = CInt(Vs(a).Substring(1, 1))
-                    Tippreihen2(Anzahlr, 3) = CInt(Vs(a).Substring(2, 1))
-                    Tippreihen2(Anzahlr, 4) = CInt(Vs(a).Substring(3, 1))
-                    Tippreihen2(Anzahlr, 5) = CInt(Vs(a).Substring(4, 1))
+                            ' Each row is three bytes. Each byte picks an entry of Vs whose first five
+                            ' characters are digits, giving tips 1-5, 6-10 and 11-15.
+                            Tippreihen2(Anzahlr, 1) = CInt(Vs(a).Substring(0, 1))
+                            Tippreihen2(Anzahlr, 2) = CInt(Vs(a).Substring(1, 1))
+                            Tippreihen2(Anzahlr, 3) = CInt(Vs(a).Substring(2, 1))
+                            Tippreihen2(Anzahlr, 4) = CInt(Vs(a).Substring(3, 1))
+                            Tippreihen2(Anzahlr, 5) = CInt(Vs(a).Substring(4, 1))
 
-                    Tippreihen2(Anzahlr, 6) = CInt(Vs(b).Substring(0, 1))
-                    Tippreihen2(Anzahlr, 7) = CInt(Vs(b).Substring(1, 1))
-                    Tippreihen2(Anzahlr, 8) = CInt(Vs(b).Substring(2, 1))
-                    Tippreihen2(Anzahlr, 9) = CInt(Vs(b).Substring(3, 1))
-                    Tippreihen2(Anzahlr, 10) = CInt(Vs(b).Substring(4, 1))
+                            Tippreihen2(Anzahlr, 6) = CInt(Vs(b).Substring(0, 1))
+                            Tippreihen2(Anzahlr, 7) = CInt(Vs(b).Substring(1, 1))
+                            Tippreihen2(Anzahlr, 8) = CInt(Vs(b).Substring(2, 1))
+                            Tippreihen2(Anzahlr, 9) = CInt(Vs(b).Substring(3, 1))
+                            Tippreihen2(Anzahlr, 10) = CInt(Vs(b).Substring(4, 1))
 
-                    Tippreihen2(Anzahlr, 11) = CInt(Vs(c).Substring(0, 1))
-                    Tippreihen2(Anzahlr, 12) = CInt(Vs(c).Substring(1, 1))
-                    Tippreihen2(Anzahlr, 13) = CInt(Vs(c).Substring(2, 1))
-                    Tippreihen2(Anzahlr, 14) = CInt(Vs(c).Substring(3, 1))
-                    Tippreihen2(Anzahlr, 15) = CInt(Vs(c).Substring(4, 1))
-                Next
-                r.Close()
-                fs.Close()
-                End Using
+                            Tippreihen2(Anzahlr, 11) = CInt(Vs(c).Substring(0, 1))
+                            Tippreihen2(Anzahlr, 12) = CInt(Vs(c).Substring(1, 1))
+                            Tippreihen2(Anzahlr, 13) = CInt(Vs(c).Substring(2, 1))
+                            Tippreihen2(Anzahlr, 14) = CInt(Vs(c).Substring(3, 1))
+                            Tippreihen2(Anzahlr, 15) = CInt(Vs(c).Substring(4, 1))
+                        Next
+                        r.Close()
+                        fs.Close()
+                    End Using
                 End Using
             Next
         Catch ex As Exception

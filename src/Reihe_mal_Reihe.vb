@@ -22,14 +22,14 @@ Public Class Reihe_mal_Reihe
                     Exit Sub
                 End If
                 Using sr As New System.IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
-                Using br As New System.IO.BinaryReader(sr)
-                ' The file starts with an Int32 row count and then one byte for the tips per row.
-                ' Only this header is read here; the rows are read again when merging.
-                AnzahlReihenv1 = br.ReadInt32()
-                Systemzahlv1 = br.ReadByte()
-                br.Close()
-                sr.Close()
-                End Using
+                    Using br As New System.IO.BinaryReader(sr)
+                        ' The file starts with an Int32 row count and then one byte for the tips per row.
+                        ' Only this header is read here; the rows are read again when merging.
+                        AnzahlReihenv1 = br.ReadInt32()
+                        Systemzahlv1 = br.ReadByte()
+                        br.Close()
+                        sr.Close()
+                    End Using
                 End Using
                 TBAnzahlReihen1.Text = "Anzahl Reihen : " + AnzahlReihenv1.ToString
             End If
@@ -53,12 +53,12 @@ Public Class Reihe_mal_Reihe
                     Exit Sub
                 End If
                 Using sr As New System.IO.FileStream(OpenFileDialog2.FileName, IO.FileMode.Open, IO.FileAccess.Read)
-                Using br As New System.IO.BinaryReader(sr)
-                AnzahlReihenv2 = br.ReadInt32()
-                Systemzahlv2 = br.ReadByte()
-                br.Close()
-                sr.Close()
-                End Using
+                    Using br As New System.IO.BinaryReader(sr)
+                        AnzahlReihenv2 = br.ReadInt32()
+                        Systemzahlv2 = br.ReadByte()
+                        br.Close()
+                        sr.Close()
+                    End Using
                 End Using
                 TBAnzahlReihen2.Text = "Anzahl Reihen : " + AnzahlReihenv2.ToString
             End If
@@ -100,44 +100,44 @@ Public Class Reihe_mal_Reihe
 
         Try
             Using sr As New System.IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
-            Using br As New System.IO.BinaryReader(sr)
+                Using br As New System.IO.BinaryReader(sr)
 
-            Dim Anzahl As Integer
-            Dim Systemzahl As Integer
-            Dim sz1, sz2, sz3 As Integer
-            Anzahl = br.ReadInt32
-            Systemzahl = br.ReadByte
-            ' The row count is the one stored when button 1 loaded the file, not Anzahl. Anzahl
-            ' and Systemzahl are read only to step past the 5-byte header.
-            For r = 1 To AnzahlReihenv1
-                ' Each row takes three bytes, and each byte is an index into Vs. The Vs entry must
-                ' hold at least five digit characters, or CInt throws. sz1 fills columns 1 to 5,
-                ' sz2 fills 6 to 10 and sz3 fills 11 to 15.
-                sz1 = br.ReadByte
-                sz2 = br.ReadByte
-                sz3 = br.ReadByte
-                Tippreihen1(r, 1) = CInt(Vs(sz1).Substring(0, 1))
-                Tippreihen1(r, 2) = CInt(Vs(sz1).Substring(1, 1))
-                Tippreihen1(r, 3) = CInt(Vs(sz1).Substring(2, 1))
-                Tippreihen1(r, 4) = CInt(Vs(sz1).Substring(3, 1))
-                Tippreihen1(r, 5) = CInt(Vs(sz1).Substring(4, 1))
+                    Dim Anzahl As Integer
+                    Dim Systemzahl As Integer
+                    Dim sz1, sz2, sz3 As Integer
+                    Anzahl = br.ReadInt32
+                    Systemzahl = br.ReadByte
+                    ' The row count is the one stored when button 1 loaded the file, not Anzahl. Anzahl
+                    ' and Systemzahl are read only to step past the 5-byte header.
+                    For r = 1 To AnzahlReihenv1
+                        ' Each row takes three bytes, and each byte is an index into Vs. The Vs entry must
+                        ' hold at least five digit characters, or CInt throws. sz1 fills columns 1 to 5,
+                        ' sz2 fills 6 to 10 and sz3 fills 11 to 15.
+                        sz1 = br.ReadByte
+                        sz2 = br.ReadByte
+                        sz3 = br.ReadByte
+                        Tippreihen1(r, 1) = CInt(Vs(sz1).Substring(0, 1))
+                        Tippreihen1(r, 2) = CInt(Vs(sz1).Substring(1, 1))
+                        Tippreihen1(r, 3) = CInt(Vs(sz1).Substring(2, 1))
+                        Tippreihen1(r, 4) = CInt(Vs(sz1).Substring(3, 1))
+                        Tippreihen1(r, 5) = CInt(Vs(sz1).Substring(4, 1))
 
-                Tippreihen1(r, 6) = CInt(Vs(sz2).Substring(0, 1))
-                Tippreihen1(r, 7) = CInt(Vs(sz2).Substring(1, 1))
-                Tippreihen1(r, 8) = CInt(Vs(sz2).Substring(2, 1))
-                Tippreihen1(r, 9) = CInt(Vs(sz2).Substring(3, 1))
-                Tippreihen1(r, 10) = CInt(Vs(sz2).Substring(4, 1))
+                        Tippreihen1(r, 6) = CInt(Vs(sz2).Substring(0, 1))
+                        Tippreihen1(r, 7) = CInt(Vs(sz2).Substring(1, 1))
+                        Tippreihen1(r, 8) = CInt(Vs(sz2).Substring(2, 1))
+                        Tippreihen1(r, 9) = CInt(Vs(sz2).Substring(3, 1))
+                        Tippreihen1(r, 10) = CInt(Vs(sz2).Substring(4, 1))
 
-                Tippreihen1(r, 11) = CInt(Vs(sz3).Substring(0, 1))
-                Tippreihen1(r, 12) = CInt(Vs(sz3).Substring(1, 1))
-                Tippreihen1(r, 13) = CInt(Vs(sz3).Substring(2, 1))
-                Tippreihen1(r, 14) = CInt(Vs(sz3).Substring(3, 1))
-                Tippreihen1(r, 15) = CInt(Vs(sz3).Substring(4, 1))
+                        Tippreihen1(r, 11) = CInt(Vs(sz3).Substring(0, 1))
+                        Tippreihen1(r, 12) = CInt(Vs(sz3).Substring(1, 1))
+                        Tippreihen1(r, 13) = CInt(Vs(sz3).Substring(2, 1))
+                        Tippreihen1(r, 14) = CInt(Vs(sz3).Substring(3, 1))
+                        Tippreihen1(r, 15) = CInt(Vs(sz3).Substring(4, 1))
 
-            Next r
-            br.Close()
-            sr.Close()
-            End Using
+                    Next r
+                    br.Close()
+                    sr.Close()
+                End Using
             End Using
 
             For r = 1 To AnzahlReihenv1
@@ -161,38 +161,38 @@ Public Class Reihe_mal_Reihe
 
         Try
             Using sr As New System.IO.FileStream(OpenFileDialog2.FileName, IO.FileMode.Open, IO.FileAccess.Read)
-            Using br As New System.IO.BinaryReader(sr)
-            Dim Anzahl As Integer
-            Dim Systemzahl As Integer
-            Dim sz1, sz2, sz3 As Integer
+                Using br As New System.IO.BinaryReader(sr)
+                    Dim Anzahl As Integer
+                    Dim Systemzahl As Integer
+                    Dim sz1, sz2, sz3 As Integer
 
-            Anzahl = br.ReadInt32
-            Systemzahl = br.ReadByte
-            For r = 1 To AnzahlReihenv2
-                sz1 = br.ReadByte
-                sz2 = br.ReadByte
-                sz3 = br.ReadByte
-                TippreihenSys2(r, 1) = CInt(Vs(sz1).Substring(0, 1))
-                TippreihenSys2(r, 2) = CInt(Vs(sz1).Substring(1, 1))
-                TippreihenSys2(r, 3) = CInt(Vs(sz1).Substring(2, 1))
-                TippreihenSys2(r, 4) = CInt(Vs(sz1).Substring(3, 1))
-                TippreihenSys2(r, 5) = CInt(Vs(sz1).Substring(4, 1))
+                    Anzahl = br.ReadInt32
+                    Systemzahl = br.ReadByte
+                    For r = 1 To AnzahlReihenv2
+                        sz1 = br.ReadByte
+                        sz2 = br.ReadByte
+                        sz3 = br.ReadByte
+                        TippreihenSys2(r, 1) = CInt(Vs(sz1).Substring(0, 1))
+                        TippreihenSys2(r, 2) = CInt(Vs(sz1).Substring(1, 1))
+                        TippreihenSys2(r, 3) = CInt(Vs(sz1).Substring(2, 1))
+                        TippreihenSys2(r, 4) = CInt(Vs(sz1).Substring(3, 1))
+                        TippreihenSys2(r, 5) = CInt(Vs(sz1).Substring(4, 1))
 
-                TippreihenSys2(r, 6) = CInt(Vs(sz2).Substring(0, 1))
-                TippreihenSys2(r, 7) = CInt(Vs(sz2).Substring(1, 1))
-                TippreihenSys2(r, 8) = CInt(Vs(sz2).Substring(2, 1))
-                TippreihenSys2(r, 9) = CInt(Vs(sz2).Substring(3, 1))
-                TippreihenSys2(r, 10) = CInt(Vs(sz2).Substring(4, 1))
+                        TippreihenSys2(r, 6) = CInt(Vs(sz2).Substring(0, 1))
+                        TippreihenSys2(r, 7) = CInt(Vs(sz2).Substring(1, 1))
+                        TippreihenSys2(r, 8) = CInt(Vs(sz2).Substring(2, 1))
+                        TippreihenSys2(r, 9) = CInt(Vs(sz2).Substring(3, 1))
+                        TippreihenSys2(r, 10) = CInt(Vs(sz2).Substring(4, 1))
 
-                TippreihenSys2(r, 11) = CInt(Vs(sz3).Substring(0, 1))
-                TippreihenSys2(r, 12) = CInt(Vs(sz3).Substring(1, 1))
-                TippreihenSys2(r, 13) = CInt(Vs(sz3).Substring(2, 1))
-                TippreihenSys2(r, 14) = CInt(Vs(sz3).Substring(3, 1))
-                TippreihenSys2(r, 15) = CInt(Vs(sz3).Substring(4, 1))
-            Next r
-            br.Close()
-            sr.Close()
-            End Using
+                        TippreihenSys2(r, 11) = CInt(Vs(sz3).Substring(0, 1))
+                        TippreihenSys2(r, 12) = CInt(Vs(sz3).Substring(1, 1))
+                        TippreihenSys2(r, 13) = CInt(Vs(sz3).Substring(2, 1))
+                        TippreihenSys2(r, 14) = CInt(Vs(sz3).Substring(3, 1))
+                        TippreihenSys2(r, 15) = CInt(Vs(sz3).Substring(4, 1))
+                    Next r
+                    br.Close()
+                    sr.Close()
+                End Using
             End Using
             For r = 1 To AnzahlReihenv2
                 If r > Boxgrenze Then

@@ -83,15 +83,15 @@ Partial Public Class Tippschein_Einstellungen
         ' name "Toto-1.dat". File number 1 must not already be open.
         FileOpen(1, OrtEigeneDateien & "AnwenderDaten\Toto" & ComboBox1.SelectedIndex.ToString & ".dat", OpenMode.Binary, OpenAccess.Read)
         Try
-        ' Positions in the VB file functions are 1-based, so 1 starts reading at the first byte.
-        Seek(1, 1)
-        ' Reads 120 values in file order into wert(0) to wert(119). wert must therefore hold at
-        ' least 120 entries.
-        For x As Integer = 0 To 119
-            ' FileGetObject reads the typed format that FilePutObject writes, so the file must
-            ' hold that format in this order.
-            FileGetObject(1, wert(x))
-        Next
+            ' Positions in the VB file functions are 1-based, so 1 starts reading at the first byte.
+            Seek(1, 1)
+            ' Reads 120 values in file order into wert(0) to wert(119). wert must therefore hold at
+            ' least 120 entries.
+            For x As Integer = 0 To 119
+                ' FileGetObject reads the typed format that FilePutObject writes, so the file must
+                ' hold that format in this order.
+                FileGetObject(1, wert(x))
+            Next
         Finally
             FileClose(1)
         End Try

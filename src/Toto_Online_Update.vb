@@ -193,30 +193,30 @@ Public Class Toto_Online_Update
         Try
             Dim Dateiname As String = GetPath() + "Statistik\" & "DWette-2020.txt"
             Using fs As New FileStream(Dateiname, FileMode.Open, FileAccess.Read)
-            Dim fr As New StreamReader(fs)
-            Dim f As String
-            Dim arr() As String
-            ' The first line is a header and is skipped, so data rows are numbered from 1.
-            f = fr.ReadLine
-
-            Jahr_update = 0
-            Do
+                Dim fr As New StreamReader(fs)
+                Dim f As String
+                Dim arr() As String
+                ' The first line is a header and is skipped, so data rows are numbered from 1.
                 f = fr.ReadLine
-                If IsNothing(f) Then Exit Do
-                arr = f.Split(vbTab)
-                Jahr_update = Jahr_update + 1
-                ' Fields 0 to 25 go to columns 1 to 26 and extra fields are ignored. A row with
-                ' fewer than 26 fields throws and ends this load.
-                For i As Integer = 1 To 26
-                    Statistik13Dsingle(Jahr_update, i) = arr(i - 1)
-                    Statistik13D(Jahr_update, i) = arr(i - 1)
-                Next
-            Loop
-            ' After an error above, this line is not reached. The count then keeps its previous
-            ' value, although some rows may already be overwritten.
-            AnzahlZiehungen13D = Jahr_update
-            fr.Close()
-            fs.Close()
+
+                Jahr_update = 0
+                Do
+                    f = fr.ReadLine
+                    If IsNothing(f) Then Exit Do
+                    arr = f.Split(vbTab)
+                    Jahr_update = Jahr_update + 1
+                    ' Fields 0 to 25 go to columns 1 to 26 and extra fields are ignored. A row with
+                    ' fewer than 26 fields throws and ends this load.
+                    For i As Integer = 1 To 26
+                        Statistik13Dsingle(Jahr_update, i) = arr(i - 1)
+                        Statistik13D(Jahr_update, i) = arr(i - 1)
+                    Next
+                Loop
+                ' After an error above, this line is not reached. The count then keeps its previous
+                ' value, although some rows may already be overwritten.
+                AnzahlZiehungen13D = Jahr_update
+                fr.Close()
+                fs.Close()
             End Using
         Catch ex As Exception
             MessageBox.Show("Beim laden der Dreizehnerwette Statistik Dateien : DWette2020.txt ist ein Fehler aufgeteten bei : " & Jahr_update.ToString & " - ", "Ladefehler", MessageBoxButtons.OK)
@@ -235,53 +235,53 @@ Public Class Toto_Online_Update
                 Dim Dateiname As String = OrtEigeneDateien & "toto13" + i3.ToString + ".txt"
                 If IO.File.Exists(Dateiname) Then
                     Using fs As New FileStream(Dateiname, FileMode.Open, FileAccess.Read)
-                    Dim fr As New StreamReader(fs)
-                    Dim f As String
-                    Dim arr() As String
-                    f = fr.ReadLine
-                    ' Each year file continues numbering after the rows already loaded. Rows from
-                    ' DWette-2020.txt come first, then the year files in order from 2021.
-                    Jahr_update = AnzahlZiehungen13D
-                    Do
+                        Dim fr As New StreamReader(fs)
+                        Dim f As String
+                        Dim arr() As String
                         f = fr.ReadLine
-                        If IsNothing(f) Then Exit Do
-                        arr = f.Split(vbTab)
-                        Jahr_update = Jahr_update + 1
-                        For i As Integer = 1 To 26
+                        ' Each year file continues numbering after the rows already loaded. Rows from
+                        ' DWette-2020.txt come first, then the year files in order from 2021.
+                        Jahr_update = AnzahlZiehungen13D
+                        Do
+                            f = fr.ReadLine
+                            If IsNothing(f) Then Exit Do
+                            arr = f.Split(vbTab)
+                            Jahr_update = Jahr_update + 1
+                            For i As Integer = 1 To 26
 
-                            '    Ziehung Jahr_Tag Gew.R I2 Gew.R I2 Superzahl SSZ Blatt2 Gew Quote2 Ueberschuss
+                                '    Ziehung Jahr_Tag Gew.R I2 Gew.R I2 Superzahl SSZ Blatt2 Gew Quote2 Ueberschuss
 
-                            If ((i = 3) And (arr(i - 1) <= (Jahr_aktuell - 2).ToString) And (i3 = (Jahr_aktuell - 1))) Then
-                                Jahr_update = Jahr_update - 1
-                                Exit For
-                            End If
+                                If ((i = 3) And (arr(i - 1) <= (Jahr_aktuell - 2).ToString) And (i3 = (Jahr_aktuell - 1))) Then
+                                    Jahr_update = Jahr_update - 1
+                                    Exit For
+                                End If
 
-                            ' This test and the one above it run outside the inner Try blocks. A
-                            ' row with fewer than 26 fields therefore throws here and ends the
-                            ' whole load through the outer Catch.
-                            If (arr(i - 1) = "Jackpot") Then
-                                arr(i - 1) = "0"
-                            End If
+                                ' This test and the one above it run outside the inner Try blocks. A
+                                ' row with fewer than 26 fields therefore throws here and ends the
+                                ' whole load through the outer Catch.
+                                If (arr(i - 1) = "Jackpot") Then
+                                    arr(i - 1) = "0"
+                                End If
 
-                            'wenn zu viele abgezogen worden sind ....
-                            Try
-                                ' A value that cannot be stored in the array becomes 0 instead of
-                                ' ending the load.
-                                Statistik13Dsingle(Jahr_update, i) = arr(i - 1)
-                            Catch ex As Exception
-                                Statistik13Dsingle(Jahr_update, i) = 0.0
-                            End Try
-                            Try
-                                Statistik13D(Jahr_update, i) = arr(i - 1)
-                            Catch ex As Exception
-                                Statistik13D(Jahr_update, i) = "0"
-                            End Try
+                                'wenn zu viele abgezogen worden sind ....
+                                Try
+                                    ' A value that cannot be stored in the array becomes 0 instead of
+                                    ' ending the load.
+                                    Statistik13Dsingle(Jahr_update, i) = arr(i - 1)
+                                Catch ex As Exception
+                                    Statistik13Dsingle(Jahr_update, i) = 0.0
+                                End Try
+                                Try
+                                    Statistik13D(Jahr_update, i) = arr(i - 1)
+                                Catch ex As Exception
+                                    Statistik13D(Jahr_update, i) = "0"
+                                End Try
 
-                        Next
-                    Loop
-                    AnzahlZiehungen13D = Jahr_update
-                    fr.Close()
-                    fs.Close()
+                            Next
+                        Loop
+                        AnzahlZiehungen13D = Jahr_update
+                        fr.Close()
+                        fs.Close()
                     End Using
                 End If
                 i3 = i3 + 1
@@ -481,25 +481,25 @@ Public Class Toto_Online_Update
         Try
             Dim Dateiname As String = GetPath() + "Statistik\" & "DWette-2020.txt"
             Using fs As New FileStream(Dateiname, FileMode.Open, FileAccess.Read)
-            Dim fr As New StreamReader(fs)
-            Dim f As String
-            Dim arr() As String
-            f = fr.ReadLine
-
-            Zaehler = 0
-            Do
+                Dim fr As New StreamReader(fs)
+                Dim f As String
+                Dim arr() As String
                 f = fr.ReadLine
-                If IsNothing(f) Then Exit Do
-                arr = f.Split(vbTab)
-                Zaehler = Zaehler + 1
-                For i As Integer = 1 To 26
-                    Statistik13Dsingle(Zaehler, i) = arr(i - 1)
-                    Statistik13D(Zaehler, i) = arr(i - 1)
-                Next
-            Loop
-            AnzahlZiehungen13D = Zaehler
-            fr.Close()
-            fs.Close()
+
+                Zaehler = 0
+                Do
+                    f = fr.ReadLine
+                    If IsNothing(f) Then Exit Do
+                    arr = f.Split(vbTab)
+                    Zaehler = Zaehler + 1
+                    For i As Integer = 1 To 26
+                        Statistik13Dsingle(Zaehler, i) = arr(i - 1)
+                        Statistik13D(Zaehler, i) = arr(i - 1)
+                    Next
+                Loop
+                AnzahlZiehungen13D = Zaehler
+                fr.Close()
+                fs.Close()
             End Using
         Catch ex As Exception
             MessageBox.Show("Beim laden der Dreizehnerwette Statistik Dateien : DWette2020.txt ist ein Fehler aufgeteten bei : " & Zaehler.ToString & " - ", "Ladefehler", MessageBoxButtons.OK)
@@ -518,55 +518,55 @@ Public Class Toto_Online_Update
                 Dim Dateiname As String = OrtEigeneDateien & "toto13" + i3.ToString + ".txt"
                 If IO.File.Exists(Dateiname) Then
                     Using fs As New FileStream(Dateiname, FileMode.Open, FileAccess.Read)
-                    Dim fr As New StreamReader(fs)
-                    Dim f As String
-                    Dim arr() As String
-                    f = fr.ReadLine
-                    If i3 < 2011 Then
-                        Zaehler = AnzahlZiehungen13D - 1
-                    Else
-                        Zaehler = AnzahlZiehungen13D
-                    End If
-
-                    Do
+                        Dim fr As New StreamReader(fs)
+                        Dim f As String
+                        Dim arr() As String
                         f = fr.ReadLine
-                        If IsNothing(f) Then Exit Do
-                        arr = f.Split(vbTab)
-                        Zaehler = Zaehler + 1
-                        For i As Integer = 1 To 26
+                        If i3 < 2011 Then
+                            Zaehler = AnzahlZiehungen13D - 1
+                        Else
+                            Zaehler = AnzahlZiehungen13D
+                        End If
+
+                        Do
+                            f = fr.ReadLine
+                            If IsNothing(f) Then Exit Do
+                            arr = f.Split(vbTab)
+                            Zaehler = Zaehler + 1
+                            For i As Integer = 1 To 26
 
 
-                            ' This is the same rule as in Button1_Click. In the newest file only,
-                            ' rows whose third field is at or below Jahr_update - 2, compared as
-                            ' text, are dropped and the counter steps back.
-                            If ((i = 3) And (arr(i - 1) <= (Jahr_update - 2).ToString) And (i3 = (Jahr_update - 1))) Then
-                                Zaehler = Zaehler - 1
-                                Exit For
-                            End If
+                                ' This is the same rule as in Button1_Click. In the newest file only,
+                                ' rows whose third field is at or below Jahr_update - 2, compared as
+                                ' text, are dropped and the counter steps back.
+                                If ((i = 3) And (arr(i - 1) <= (Jahr_update - 2).ToString) And (i3 = (Jahr_update - 1))) Then
+                                    Zaehler = Zaehler - 1
+                                    Exit For
+                                End If
 
-                            ' Short rows fail here as well, outside the inner Try, and stop the
-                            ' loading of all remaining files.
-                            If (arr(i - 1) = "Jackpot") Then
-                                arr(i - 1) = "0"
-                            End If
+                                ' Short rows fail here as well, outside the inner Try, and stop the
+                                ' loading of all remaining files.
+                                If (arr(i - 1) = "Jackpot") Then
+                                    arr(i - 1) = "0"
+                                End If
 
-                            'wenn zu viele abgezogen worden sind ....
-                            Try
-                                Statistik13Dsingle(Zaehler, i) = arr(i - 1)
-                            Catch ex As Exception
-                                Statistik13Dsingle(Zaehler, i) = 0.0
-                            End Try
-                            Try
-                                Statistik13D(Zaehler, i) = arr(i - 1)
-                            Catch ex As Exception
-                                Statistik13D(Zaehler, i) = "0"
-                            End Try
+                                'wenn zu viele abgezogen worden sind ....
+                                Try
+                                    Statistik13Dsingle(Zaehler, i) = arr(i - 1)
+                                Catch ex As Exception
+                                    Statistik13Dsingle(Zaehler, i) = 0.0
+                                End Try
+                                Try
+                                    Statistik13D(Zaehler, i) = arr(i - 1)
+                                Catch ex As Exception
+                                    Statistik13D(Zaehler, i) = "0"
+                                End Try
 
-                        Next
-                    Loop
-                    AnzahlZiehungen13D = Zaehler
-                    fr.Close()
-                    fs.Close()
+                            Next
+                        Loop
+                        AnzahlZiehungen13D = Zaehler
+                        fr.Close()
+                        fs.Close()
                     End Using
                 End If
                 i3 = i3 + 1
