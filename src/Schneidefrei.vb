@@ -11,6 +11,16 @@ Public Class Schneidefrei
     ''' </summary>
     Dim z12, z11, z10, z9 As Integer
 
+    ''' <summary>
+    ''' Each of the first 13 characters of the winning row must be a single digit. Text shorter than
+    ''' 13 characters or with a non-digit among them is reported, and the calculation does not run.
+    ''' </summary>
+    Private Function GewinnreiheGueltig() As Boolean
+        If System.Text.RegularExpressions.Regex.IsMatch(Me.TextBox1.Text, "^[0-9]{13}") Then Return True
+        MessageBox.Show("Die Gewinnreihe muss aus 13 Ziffern bestehen.", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Return False
+    End Function
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim VRZ, j, h, i, k As Integer
         Dim Quersumme(15) As Integer
@@ -19,12 +29,7 @@ Public Class Schneidefrei
         Dim Temp(15) As Integer
         Dim Tippreihe1(13), Tippreihen1(13) As Integer
 
-        ' Each of the first 13 characters must be a single digit. Text shorter than 13 characters
-        ' or with a non-digit among them is reported and the calculation does not run.
-        If Not System.Text.RegularExpressions.Regex.IsMatch(Me.TextBox1.Text, "^[0-9]{13}") Then
-            MessageBox.Show("Die Gewinnreihe muss aus 13 Ziffern bestehen.", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If Not GewinnreiheGueltig() Then Exit Sub
         Tippreihe1(1) = CInt(Me.TextBox1.Text.Substring(0, 1))
         Tippreihe1(2) = CInt(Me.TextBox1.Text.Substring(1, 1))
         Tippreihe1(3) = CInt(Me.TextBox1.Text.Substring(2, 1))
@@ -449,10 +454,7 @@ Public Class Schneidefrei
         Dim Tippreihe1(13), Tippreihen1(13) As Integer
         Dim ma, mi As Integer
 
-        If Not System.Text.RegularExpressions.Regex.IsMatch(Me.TextBox1.Text, "^[0-9]{13}") Then
-            MessageBox.Show("Die Gewinnreihe muss aus 13 Ziffern bestehen.", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If Not GewinnreiheGueltig() Then Exit Sub
         Tippreihe1(1) = CInt(Me.TextBox1.Text.Substring(0, 1))
         Tippreihe1(2) = CInt(Me.TextBox1.Text.Substring(1, 1))
         Tippreihe1(3) = CInt(Me.TextBox1.Text.Substring(2, 1))
