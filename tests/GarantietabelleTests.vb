@@ -6,6 +6,16 @@ Public Class GarantietabelleTests
         Return Fenster.Controls(Name).Text
     End Function
 
+    ''' <summary>Loads the rows, opens Garantietabelle, checks the filter Auswahl picks and runs the check
+    ''' (Button46) without a message box.</summary>
+    Private Shared Function Berechnet(Auswahl As Func(Of Garantietabelle, RadioButton), SystemZahl As Byte, ParamArray Reihen() As String) As Garantietabelle
+        SystemLaden(SystemZahl, Reihen)
+        Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
+        Auswahl(Fenster).Checked = True
+        Assert.Empty(Meldungen(Sub() Fenster.Button46.PerformClick()))
+        Return Fenster
+    End Function
+
     <Fact>
     Public Sub Garantietabelle_AnalysiertDasSystem_BeimOeffnenUndAktualisieren()
         SystemLaden(13, System27())
@@ -32,10 +42,7 @@ Public Class GarantietabelleTests
 
     <Fact>
     Public Sub Garantietabelle_PrueftJedesGetippteErgebnis_MitDemGeladenenSystem()
-        SystemLaden(13, System27())
-        Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
-        Fenster.RadioButton8.Checked = True
-        Assert.Empty(Meldungen(Sub() Fenster.Button46.PerformClick()))
+        Dim Fenster = Berechnet(Function(F) F.RadioButton8, 13, System27())
         Assert.Equal("27", Fenster.TextBox74.Text)
         Assert.Equal(13, CInt(SystemZahl))
         ' Every outcome is hit 13 times by one row, 12 times by 6, 11 times by 12 and 10 times by 8.
@@ -46,30 +53,21 @@ Public Class GarantietabelleTests
 
     <Fact>
     Public Sub Garantietabelle_GrenzenDerAnzahlen_LassenNurPassendeErgebnisseZu()
-        SystemLaden(13, System27())
-        Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
-        Fenster.RadioButton3.Checked = True
-        Assert.Empty(Meldungen(Sub() Fenster.Button46.PerformClick()))
+        Dim Fenster = Berechnet(Function(F) F.RadioButton3, 13, System27())
         ' 10 to 13 ones, at most 3 draws and 3 away wins: 2288 + 312 + 26 + 1 outcomes of 13 matches.
         Assert.Equal("2627", Fenster.TextBox74.Text)
     End Sub
 
     <Fact>
     Public Sub Garantietabelle_FolgenWieImSystem_PrueftJedeFolgeDerReihe()
-        SystemLaden(13, System27())
-        Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
-        Fenster.RadioButton5.Checked = True
-        Assert.Empty(Meldungen(Sub() Fenster.Button46.PerformClick()))
+        Dim Fenster = Berechnet(Function(F) F.RadioButton5, 13, System27())
         ' The system's longest runs: thirteen 1s, three 0s, three 2s; outcomes without 0000 or 2222.
         Assert.Equal("1328401", Fenster.TextBox74.Text)
     End Sub
 
     <Fact>
     Public Sub Garantietabelle_ElfSpiele_ListetDieRaenge()
-        SystemLaden(11, "11111111111", "11111111110", "11111111112")
-        Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
-        Fenster.RadioButton8.Checked = True
-        Assert.Empty(Meldungen(Sub() Fenster.Button46.PerformClick()))
+        Dim Fenster = Berechnet(Function(F) F.RadioButton8, 11, "11111111111", "11111111110", "11111111112")
         ' Each of the 3 outcomes is hit 11 times by one row and 10 times by the other two.
         Assert.Equal({"1", "2", "0", "0", "3", "100"}, Fenster.ListView1.Items.Cast(Of ListViewItem).Single().SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))
     End Sub
