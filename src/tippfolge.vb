@@ -67,8 +67,8 @@ Public Class Tippfolge
             End If
 
 
-            ' Any von above 0 rejects a run of length one, at the first position or between two
-            ' other results.
+            ' Any von above 0 rejects a run of length one, at the first or last position or between
+            ' two other results.
             If Tippreihen(i, 1) = 1 And Tippreihen(i, 2) <> 1 And Me.NumericUpDown1.Value > 0 Then
                 k = 1
             End If
@@ -77,6 +77,9 @@ Public Class Tippfolge
                     k = 1
                 End If
             Next
+            If Tippreihen(i, SystemZahl) = 1 And Tippreihen(i, SystemZahl - 1) <> 1 And Me.NumericUpDown1.Value > 0 Then
+                k = 1
+            End If
 
             If Tippreihen(i, 1) = 0 And Tippreihen(i, 2) <> 0 And Me.NumericUpDown3.Value > 0 Then
                 k = 1
@@ -86,6 +89,9 @@ Public Class Tippfolge
                     k = 1
                 End If
             Next
+            If Tippreihen(i, SystemZahl) = 0 And Tippreihen(i, SystemZahl - 1) <> 0 And Me.NumericUpDown3.Value > 0 Then
+                k = 1
+            End If
 
             If Tippreihen(i, 1) = 2 And Tippreihen(i, 2) <> 2 And Me.NumericUpDown5.Value > 0 Then
                 k = 1
@@ -95,9 +101,12 @@ Public Class Tippfolge
                     k = 1
                 End If
             Next
+            If Tippreihen(i, SystemZahl) = 2 And Tippreihen(i, SystemZahl - 1) <> 2 And Me.NumericUpDown5.Value > 0 Then
+                k = 1
+            End If
 
 
-            ' Only a von of exactly 2 also rejects runs of length two.
+            ' Only a von of exactly 2 also rejects runs of length two, at the row's ends too.
             If Tippreihen(i, 1) = 1 And Tippreihen(i, 2) = 1 And Tippreihen(i, 3) <> 1 And Me.NumericUpDown1.Value = 2 Then
                 k = 1
             End If
@@ -106,6 +115,9 @@ Public Class Tippfolge
                     k = 1
                 End If
             Next
+            If Tippreihen(i, SystemZahl) = 1 And Tippreihen(i, SystemZahl - 1) = 1 And Tippreihen(i, SystemZahl - 2) <> 1 And Me.NumericUpDown1.Value = 2 Then
+                k = 1
+            End If
 
             If Tippreihen(i, 1) = 0 And Tippreihen(i, 2) = 0 And Tippreihen(i, 3) <> 0 And Me.NumericUpDown3.Value = 2 Then
                 k = 1
@@ -115,6 +127,9 @@ Public Class Tippfolge
                     k = 1
                 End If
             Next
+            If Tippreihen(i, SystemZahl) = 0 And Tippreihen(i, SystemZahl - 1) = 0 And Tippreihen(i, SystemZahl - 2) <> 0 And Me.NumericUpDown3.Value = 2 Then
+                k = 1
+            End If
 
             If Tippreihen(i, 1) = 2 And Tippreihen(i, 2) = 2 And Tippreihen(i, 3) <> 2 And Me.NumericUpDown5.Value = 2 Then
                 k = 1
@@ -124,6 +139,9 @@ Public Class Tippfolge
                     k = 1
                 End If
             Next
+            If Tippreihen(i, SystemZahl) = 2 And Tippreihen(i, SystemZahl - 1) = 2 And Tippreihen(i, SystemZahl - 2) <> 2 And Me.NumericUpDown5.Value = 2 Then
+                k = 1
+            End If
 
             If k = 0 Then
                 counterges = counterges + 1

@@ -41,6 +41,10 @@ Public Class FilterTests
         F.Button1.PerformClick()
         Assert.Equal(25, AnzahlReihen2)
         Assert.Equal("25", F.TBAnzahlReihen2.Text)
+        ' A von of 2 for 1 rejects runs of one or two 1s, at the row's end too (…011, …x01).
+        F.NumericUpDown1.Value = 2 : F.NumericUpDown4.Value = 14 : F.NumericUpDown6.Value = 14
+        F.Button1.PerformClick()
+        Assert.Equal(15, AnzahlReihen2)
     End Sub
 
     <Fact>
