@@ -17,9 +17,9 @@ Partial Public Class Garantietabelle
             ListView1.Items.Clear()
             ListView2.Items.Clear()
             ' Row 0 is unused, and columns 1 to SystemZahl hold one outcome of 0, 1 or 2 per
-            ' match. There is room for 1,500,000 outcomes after filtering. Unfiltered, 12 matches
-            ' fit (3^12 = 531,441) but 13 do not (3^13 = 1,594,323).
-            ReDim Tippreihen2(1500000, 15)
+            ' match. There is room for at least 1,500,000 outcomes, and for all 3^SystemZahl of
+            ' them unfiltered (3^13 = 1,594,323).
+            ReDim Tippreihen2(Math.Max(1500000, 3 ^ SystemZahl), 15)
 
             For i = 1 To SystemZahl 'ändert sich L[1,3]  und L[1,4] so wird dies örtlich geändert und kann auch 1 und mehr sein 
 

@@ -66,6 +66,16 @@ Public Class GarantietabelleTests
     End Sub
 
     <Fact>
+    Public Sub Garantietabelle_DreizehnSpieleOhneFilter_PruefenAlleErgebnisse()
+        SystemLaden(13, "1111111111111")
+        Dim Fenster = CType(Oeffnen("Garantietabelle", "Garantietabelle"), Garantietabelle)
+        Assert.Empty(Meldungen(Sub() Fenster.Button46.PerformClick()))
+        ' All 3^13 outcomes; one of them is the row itself.
+        Assert.Equal("1594323", Fenster.TextBox74.Text)
+        Assert.Equal(5, Fenster.ListView1.Items.Count)
+    End Sub
+
+    <Fact>
     Public Sub Garantietabelle_ElfSpiele_ListetDieRaenge()
         Dim Fenster = Berechnet(Function(F) F.RadioButton8, 11, "11111111111", "11111111110", "11111111112")
         ' Each of the 3 outcomes is hit 11 times by one row and 10 times by the other two.
