@@ -907,10 +907,9 @@ Public Class Kombinationen
                                 For sp5 = sp3 + 1 To 13
                                     For sp6 = 0 To 2
                                         sz = sz + 1
-                                        ' Writes "label,rank" lines in the order z2z currently holds.
-                                        ' All 7722 entries must be filled, as they are after the
-                                        ' sorted triple view. An entry that is still Nothing makes
-                                        ' ToString throw.
+                                        ' Writes "label,rank" lines in the order z2z currently holds,
+                                        ' up to the first entry that no view has filled yet.
+                                        If z2z(sz) Is Nothing Then Exit Try
                                         file.WriteLine(z2z(sz).ToString + "," + sz.ToString)
                                     Next
                                 Next
