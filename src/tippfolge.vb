@@ -24,13 +24,13 @@ Public Class Tippfolge
                 If Tippreihen(i, j) = 1 And Tippreihen(i, j + 1) = 1 Then
                     m = m + 1
                 Else
-                    If m >= Me.NumericUpDown2.Value Then
+                    If Tippreihen(i, j) = 1 And m >= Me.NumericUpDown2.Value Then
                         k = 1
                     End If
                     m = 0
                 End If
             Next
-            If m >= Me.NumericUpDown2.Value Then
+            If Tippreihen(i, SystemZahl) = 1 And m >= Me.NumericUpDown2.Value Then
                 k = 1
             End If
 
@@ -39,15 +39,14 @@ Public Class Tippfolge
                 If Tippreihen(i, j) = 0 And Tippreihen(i, j + 1) = 0 Then
                     m = m + 1
                 Else
-                    ' A bis of 0 rejects at every pair that is not 0-0, because m >= 0 always
-                    ' holds there.
-                    If m >= Me.NumericUpDown4.Value Then
+                    ' Only a run of 0s that ends here is checked, so a bis of 0 rejects any 0.
+                    If Tippreihen(i, j) = 0 And m >= Me.NumericUpDown4.Value Then
                         k = 1
                     End If
                     m = 0
                 End If
             Next
-            If m >= Me.NumericUpDown4.Value Then
+            If Tippreihen(i, SystemZahl) = 0 And m >= Me.NumericUpDown4.Value Then
                 k = 1
             End If
 
@@ -56,13 +55,13 @@ Public Class Tippfolge
                 If Tippreihen(i, j) = 2 And Tippreihen(i, j + 1) = 2 Then
                     m = m + 1
                 Else
-                    If m >= Me.NumericUpDown6.Value Then
+                    If Tippreihen(i, j) = 2 And m >= Me.NumericUpDown6.Value Then
                         k = 1
                     End If
                     m = 0
                 End If
             Next
-            If m >= Me.NumericUpDown6.Value Then
+            If Tippreihen(i, SystemZahl) = 2 And m >= Me.NumericUpDown6.Value Then
                 k = 1
             End If
 

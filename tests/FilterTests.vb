@@ -37,6 +37,10 @@ Public Class FilterTests
         ' Rows with match 11 = "1" hold a run of at least eleven 1s; 1111111111111 ends in it.
         Assert.Equal(18, AnzahlReihen2)
         Assert.DoesNotContain("1 1 1 1 1 1 1 1 1 1 1 1 1 ", F.ListBox2.Items.Cast(Of String)())
+        ' A bis of 0 for 0 keeps the 8 rows without any 0.
+        F.NumericUpDown2.Value = 14 : F.NumericUpDown4.Value = 0
+        F.Button1.PerformClick()
+        Assert.Equal(8, AnzahlReihen2)
         F.NumericUpDown2.Value = 14 : F.NumericUpDown4.Value = 2 : F.NumericUpDown6.Value = 2
         F.Button1.PerformClick()
         Assert.Equal(25, AnzahlReihen2)
